@@ -1,0 +1,48 @@
+Public Class lavoratori_search
+    Private Sub btn_searchimp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_searchimp.Click
+        cercaLav()
+    End Sub
+
+    Private Sub chiudi()
+
+        Me.Dispose()
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        chiudi()
+    End Sub
+
+    Private Sub imprese_search_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles impsearch_anag.KeyUp, impsearch_piva.KeyUp
+        ' 13 is Enter, so pressing Enter in either box runs the search.
+        If e.KeyValue = 13 Then
+            cercaLav()
+        End If
+    End Sub
+
+    Private Sub cercaLav()
+        Me.Cursor = Cursors.WaitCursor
+        Dim anagstr As String = impsearch_anag.Text.Replace("*", "")
+        anagstr = anagstr.Replace("'", "''")
+        Dim pivastr As String = impsearch_piva.Text.Replace("*", "").Replace("'", "''")
+        ' This filters the lavoratori form's binding source. "*" is removed because it is the
+        ' wildcard in this filter syntax, and quotes are doubled so an apostrophe stays inside the
+        ' literal.
+        lavoratori.LavoratoriBindingSource.Filter = String.Format("anagrafica LIKE '*" & anagstr & "*' AND codfisc LIKE '*" & pivastr & "*'")
+        Me.Cursor = Cursors.Default
+
+    End Sub
+     
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Me.Cursor = Cursors.WaitCursor
+        ' Both patterns are reset to '*' instead of clearing the filter.
+        lavoratori.LavoratoriBindingSource.Filter = String.Format("anagrafica LIKE '*' AND codfisc LIKE '*'")
+        Me.Cursor = Cursors.Default
+    End Sub
+
+    ''' <summary>
+    ''' Closing from the title bar also disposes the form, the same as Chiudi.
+    ''' </summary>
+    Private Sub LavoratoriTableClosed() Handles MyBase.FormClosed
+        chiudi()
+    End Sub
+End Class
