@@ -80,7 +80,6 @@ Partial Class imprese
         '
         Me.ImpreseBindingSource.DataMember = "imprese"
         Me.ImpreseBindingSource.DataSource = Me.DbDataSet
-        Me.ImpreseBindingSource.Sort = "anagrafica ASC"
         '
         'DbDataSet
         '
@@ -264,6 +263,7 @@ Partial Class imprese
         CType(Me.impreseList, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ImpreseBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DbDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ImpreseBindingSource.Sort = "anagrafica ASC"
         Me.impreseStatus.ResumeLayout(False)
         Me.impreseStatus.PerformLayout()
         Me.Panel1.ResumeLayout(False)

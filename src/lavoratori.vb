@@ -31,7 +31,7 @@ Public Class lavoratori
     End Sub
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         'esci
-        Me.Dispose()
+        Me.Close()
     End Sub
     Private Sub lavoratoriAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lavoratoriAdd.Click
         lavoratori_new.ShowDialog(Me)

@@ -316,7 +316,7 @@ Public Class ordini
     End Sub
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub printButton_Click(sender As System.Object, e As System.EventArgs)

@@ -76,7 +76,7 @@ Public Module Ui
     Public Sub WaitFor(ByVal condition As Func(Of Boolean))
         Dim limit As Date = Now.AddSeconds(30)
         While Not condition()
-            If Now > limit Then Throw New TimeoutException()
+            If Now > limit Then Throw New TimeoutException(String.Join(" | ", Messages))
             Application.DoEvents()
             Thread.Sleep(10)
         End While
