@@ -57,7 +57,7 @@ Public Class imprese
                 ' not refilled, so the count is taken from the grid rows.
                 If oReader.RecordsAffected = 1 Then
                     Cursor = Cursors.WaitCursor
-                    impreseList.Rows.Remove(impreseList.CurrentRow)
+                    CType(impreseList.CurrentRow.DataBoundItem, DataRowView).Delete()
                     impreseStatusLabel.Text = "Imprese presenti: " & impreseList.RowCount
                     Cursor = Cursors.Default
                 Else

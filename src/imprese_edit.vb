@@ -68,9 +68,9 @@ Public Class imprese_edit
         buttonSave.Enabled = active
         buttonDel.Enabled = active
         If active Then
-            buttonLocked.Image = System.Drawing.Image.FromFile(Application.StartupPath() & "\images\unlocked.png")
+            buttonLocked.Image = System.Drawing.Image.FromFile(IO.Path.Combine(Application.StartupPath(), "images", "unlocked.png"))
         Else
-            buttonLocked.Image = System.Drawing.Image.FromFile(Application.StartupPath() & "\images\locked.png")
+            buttonLocked.Image = System.Drawing.Image.FromFile(IO.Path.Combine(Application.StartupPath(), "images", "locked.png"))
         End If
 
         If save Then
@@ -190,7 +190,7 @@ Public Class imprese_edit
                 Me.Cursor = Cursors.WaitCursor
                 ' The current list row is removed instead of reloading the list, so that row must
                 ' still be the one this dialog was opened for.
-                imprese.impreseList.Rows.Remove(imprese.impreseList.CurrentRow)
+                CType(imprese.impreseList.CurrentRow.DataBoundItem, DataRowView).Delete()
                 imprese.impreseStatusLabel.Text = "Imprese presenti: " & imprese.ImpreseBindingSource.Count()
             End If
             cn.Close()

@@ -67,7 +67,7 @@ Public Class lavoratori
                     Me.Cursor = Cursors.WaitCursor
                     ' The row is dropped from the grid instead of refilling from the database, so
                     ' the count below comes from the grid.
-                    Me.lavoratoriList.Rows.Remove(Me.lavoratoriList.CurrentRow)
+                    CType(Me.lavoratoriList.CurrentRow.DataBoundItem, DataRowView).Delete()
                     lavoratoriStatusLabel.Text = "Lavoratori presenti: " & Me.lavoratoriList.RowCount
                     Me.Cursor = Cursors.Default
                 Else

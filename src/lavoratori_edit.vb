@@ -115,9 +115,9 @@ Public Class lavoratori_edit
         buttonDel.Enabled = active
         If active = True Then
             ' The icon files must exist under the images folder next to the executable.
-            Me.buttonLocked.Image = Image.FromFile(Application.StartupPath & "\images\unlocked.png")
+            Me.buttonLocked.Image = Image.FromFile(IO.Path.Combine(Application.StartupPath, "images", "unlocked.png"))
         Else
-            Me.buttonLocked.Image = Image.FromFile(Application.StartupPath & "\images\locked.png")
+            Me.buttonLocked.Image = Image.FromFile(IO.Path.Combine(Application.StartupPath, "images", "locked.png"))
         End If
         If save = True Then
             cn.Open()
@@ -338,7 +338,7 @@ Public Class lavoratori_edit
                 Me.Cursor = Cursors.WaitCursor
                 ' This removes the grid's current row instead of refilling the grid, so that row
                 ' must still be the edited worker.
-                lavoratori.lavoratoriList.Rows.Remove(lavoratori.lavoratoriList.CurrentRow)
+                CType(lavoratori.lavoratoriList.CurrentRow.DataBoundItem, DataRowView).Delete()
                 lavoratori.lavoratoriStatusLabel.Text = "Lavoratori presenti: " & lavoratori.LavoratoriBindingSource.Count
             Else
                 MsgBox("Impossibile eliminare l'anagrafica", MsgBoxStyle.Critical, "Errore!")

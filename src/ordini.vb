@@ -102,7 +102,7 @@ Public Class ordini
                 dr = cmd.ExecuteReader
                 If dr.RecordsAffected = 1 Then
                     Me.Cursor = Cursors.WaitCursor
-                    articoliList.Rows.Remove(articoliList.CurrentRow)
+                    CType(articoliList.CurrentRow.DataBoundItem, DataRowView).Delete()
                     impreseStatusLabel.Text = "Articoli in questo ordine: " & articoliList.RowCount
                     Me.Cursor = Cursors.Default
                     ' Removing an article also drops the order's ordinilav and ordinigen rows and

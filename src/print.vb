@@ -9,11 +9,16 @@ Module print
     Public tabellaDaStampare As DataGridView
     Public printHeader As String = ""
 
-    ' La prossima riga da stampare; ogni pagina riprende da qui.
+    ' La prossima riga da stampare: ogni pagina riprende da qui.
     Private rigaCorrente As Integer
+    Private colonne As List(Of DataGridViewColumn)
+    Private larghezze As List(Of Single)
 
     Public Sub preparaStampa(ByVal sender As Object, ByVal e As PrintEventArgs)
         rigaCorrente = 0
+        ' Le colonne visibili, nell'ordine in cui la griglia le mostra.
+        colonne = tabellaDaStampare.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).ToList()
+        larghezze = Nothing
     End Sub
 
     Public Sub inizioStampa(ByVal sender As Object, ByVal e As PrintPageEventArgs)
@@ -24,27 +29,28 @@ Module print
         Dim area As Rectangle = e.MarginBounds
         Dim y As Single = area.Top
 
+        ' Ogni colonna è larga quanto il suo testo più lungo; se non stanno nella pagina si
+        ' restringono tutte in proporzione.
+        If larghezze Is Nothing Then
+            larghezze = New List(Of Single)
+            For Each colonna As DataGridViewColumn In colonne
+                Dim massima As Single = e.Graphics.MeasureString(colonna.HeaderText, grassetto).Width
+                For Each riga As DataGridViewRow In tabellaDaStampare.Rows
+                    massima = Math.Max(massima, e.Graphics.MeasureString(testo(riga, colonna), carattere).Width)
+                Next
+                larghezze.Add(massima + 6)
+            Next
+            Dim totale As Single = larghezze.Sum()
+            If totale > area.Width Then larghezze = larghezze.Select(Function(l) l * area.Width / totale).ToList()
+        End If
+
         e.Graphics.DrawString(printHeader, titolo, Brushes.Black, area.Left, y)
         y += titolo.GetHeight(e.Graphics) + 10
 
-        ' Le colonne visibili nell'ordine della griglia, larghe in proporzione a come appaiono.
-        Dim colonne As New List(Of DataGridViewColumn)
-        Dim larghezzaTotale As Single = 0
-        For Each colonna As DataGridViewColumn In tabellaDaStampare.Columns
-            If colonna.Visible Then
-                colonne.Add(colonna)
-                larghezzaTotale += colonna.Width
-            End If
-        Next
-        colonne.Sort(Function(a, b) a.DisplayIndex.CompareTo(b.DisplayIndex))
-
-        Dim formato As New StringFormat(StringFormatFlags.NoWrap)
-        formato.Trimming = StringTrimming.EllipsisCharacter
         Dim x As Single = area.Left
-        For Each colonna As DataGridViewColumn In colonne
-            Dim larghezza As Single = area.Width * colonna.Width / larghezzaTotale
-            e.Graphics.DrawString(colonna.HeaderText, grassetto, Brushes.Black, New RectangleF(x, y, larghezza, altezzaRiga), formato)
-            x += larghezza
+        For i As Integer = 0 To colonne.Count - 1
+            scrivi(e.Graphics, colonne(i).HeaderText, grassetto, x, y, larghezze(i))
+            x += larghezze(i)
         Next
         y += altezzaRiga
         e.Graphics.DrawLine(Pens.Black, area.Left, y, area.Right, y)
@@ -58,15 +64,26 @@ Module print
             Dim riga As DataGridViewRow = tabellaDaStampare.Rows(rigaCorrente)
             If Not riga.IsNewRow Then
                 x = area.Left
-                For Each colonna As DataGridViewColumn In colonne
-                    Dim larghezza As Single = area.Width * colonna.Width / larghezzaTotale
-                    e.Graphics.DrawString(Convert.ToString(riga.Cells(colonna.Index).FormattedValue), carattere, Brushes.Black, New RectangleF(x, y, larghezza, altezzaRiga), formato)
-                    x += larghezza
+                For i As Integer = 0 To colonne.Count - 1
+                    scrivi(e.Graphics, testo(riga, colonne(i)), carattere, x, y, larghezze(i))
+                    x += larghezze(i)
                 Next
                 y += altezzaRiga
             End If
             rigaCorrente += 1
         End While
         e.HasMorePages = False
+    End Sub
+
+    Private Function testo(ByVal riga As DataGridViewRow, ByVal colonna As DataGridViewColumn) As String
+        Return Convert.ToString(riga.Cells(colonna.Index).FormattedValue)
+    End Function
+
+    ' Il testo, accorciato finché sta nella colonna.
+    Private Sub scrivi(ByVal g As Graphics, ByVal testo As String, ByVal carattere As Font, ByVal x As Single, ByVal y As Single, ByVal larghezza As Single)
+        While testo.Length > 0 AndAlso g.MeasureString(testo, carattere).Width > larghezza
+            testo = testo.Substring(0, testo.Length - 1)
+        End While
+        g.DrawString(testo, carattere, Brushes.Black, x, y)
     End Sub
 End Module

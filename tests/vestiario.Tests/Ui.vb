@@ -16,25 +16,57 @@ Public Module Ui
     Public Messages As List(Of String)
     Public Replies As Queue(Of MsgBoxResult)
     Public OnDialog As Action(Of Form)
+    Private failure As Exception
+    Private watcher As System.Windows.Forms.Timer
 
+    Private ReadOnly lavori As New System.Collections.Concurrent.BlockingCollection(Of Action)
+    Private uiThread As Thread
+
+    ''' <summary>
+    ''' Runs the body on the one thread that runs every test: under Mono the timers of a new
+    ''' thread that shows forms do not tick once an earlier such thread has ended.
+    ''' </summary>
     Public Sub Run(ByVal body As Action)
-        Dim failure As Exception = Nothing
-        Dim thread As New Thread(
+        If uiThread Is Nothing Then
+            uiThread = New Thread(
+                Sub()
+                    AddHandler Application.ThreadException, Sub(sender, e) failure = If(failure, e.Exception)
+                    ' As the program's start does.
+                    AddHandler Application.Idle, AddressOf vestiario.My.MyApplication.seguiFinestreModali
+                    For Each lavoro As Action In lavori.GetConsumingEnumerable()
+                        lavoro()
+                    Next
+                End Sub)
+            uiThread.IsBackground = True
+            uiThread.SetApartmentState(ApartmentState.STA)
+            uiThread.Start()
+        End If
+        failure = Nothing
+        Dim fatto As New ManualResetEvent(False)
+        lavori.Add(
             Sub()
                 Try
                     Prepare()
                     body()
                 Catch ex As Exception
-                    failure = ex
+                    failure = If(failure, ex)
                 Finally
+                    watcher.Dispose()
+                    ' The program's default form instances go with the test.
+                    Dim forms As Object = vestiario.My.MyProject.Forms
+                    For Each campo As Reflection.FieldInfo In forms.GetType().GetFields(Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance)
+                        If GetType(Form).IsAssignableFrom(campo.FieldType) AndAlso campo.GetValue(forms) IsNot Nothing Then
+                            CType(campo.GetValue(forms), Form).Dispose()
+                            campo.SetValue(forms, Nothing)
+                        End If
+                    Next
                     For Each form As Form In Application.OpenForms.Cast(Of Form).ToList()
                         form.Dispose()
                     Next
+                    fatto.Set()
                 End Try
             End Sub)
-        thread.SetApartmentState(ApartmentState.STA)
-        thread.Start()
-        thread.Join()
+        fatto.WaitOne()
         If failure IsNot Nothing Then Throw New Exception(failure.ToString(), failure)
     End Sub
 
@@ -50,11 +82,20 @@ Public Module Ui
                 cmd.ExecuteNonQuery()
             End Using
         End Using
+        ' The program reads its images from the folder of the running executable, which here is
+        ' the test host's.
+        Dim immagini As String = Path.Combine(Application.StartupPath, "images")
+        If Not Directory.Exists(immagini) Then
+            Directory.CreateDirectory(immagini)
+            For Each immagine As String In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "images"))
+                File.Copy(immagine, Path.Combine(immagini, Path.GetFileName(immagine)))
+            Next
+        End If
         vestiario.files_path = ""
         Messages = New List(Of String)
         Replies = New Queue(Of MsgBoxResult)
         OnDialog = Nothing
-        Dim watcher As New System.Windows.Forms.Timer With {.Interval = 50}
+        watcher = New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler watcher.Tick, AddressOf Answer
         watcher.Start()
     End Sub
@@ -64,10 +105,22 @@ Public Module Ui
             If Not form.Visible OrElse Not form.Modal OrElse Equals(form.Tag, "seen") Then Continue For
             form.Tag = "seen"
             If form.GetType().Name = "MessageBoxForm" Then
-                Messages.Add(CStr(form.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(form)))
-                form.DialogResult = If(Replies.Count > 0, CType(Replies.Dequeue(), DialogResult), DialogResult.OK)
+                Dim campi As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+                Messages.Add(CStr(form.GetType().GetField("msgbox_text", campi).GetValue(form)))
+                Dim domanda As Boolean = CType(form.GetType().GetField("msgbox_buttons", campi).GetValue(form), MessageBoxButtons) = MessageBoxButtons.YesNo
+                form.DialogResult = If(domanda, CType(If(Replies.Count > 0, Replies.Dequeue(), MsgBoxResult.No), DialogResult), DialogResult.OK)
             ElseIf OnDialog IsNot Nothing Then
-                OnDialog(form)
+                ' Run after the tick, so that the message boxes that the dialog shows are answered
+                ' too. A failed check ends the test: the dialog closes and Run reports it.
+                form.BeginInvoke(
+                    Sub()
+                        Try
+                            OnDialog(form)
+                        Catch ex As Exception
+                            failure = If(failure, ex)
+                            form.Dispose()
+                        End Try
+                    End Sub)
             End If
         Next
     End Sub
@@ -80,6 +133,11 @@ Public Module Ui
             Application.DoEvents()
             Thread.Sleep(10)
         End While
+    End Sub
+
+    ''' <summary>Selects a row of a list as a click does.</summary>
+    Public Sub Seleziona(ByVal grid As DataGridView, ByVal riga As Integer)
+        grid.CurrentCell = grid.Rows(riga).Cells(0)
     End Sub
 
     Public Function Sql(ByVal query As String) As DataTable
