@@ -63,8 +63,8 @@ Public Class lavoratori_edit
         If dr.Read() Then
                 Dim tmp As String = ""
                 ' These ordinals follow the column order of lavoratori.*, and column 2 is not
-                ' shown. The sizes at 19–26 assume lavoratori has 18 columns, which puts
-                ' taglie.idlavoro at 18.
+                ' shown. lavoratori has 19 columns, which puts taglie.idlavoro at 19 and the sizes
+                ' at 20–27.
                 Me.newlav_cod.Text = dr(0)
                 Me.newlav_imp.SelectedValue = dr(1)
                 Me.newlav_anagr.Text = dr(3)
@@ -90,14 +90,14 @@ Public Class lavoratori_edit
 
                 ' ToString turns a NULL from the LEFT JOIN into "", which selects the blank first
                 ' item. A stored number such as 48 becomes "48", which matches the list text.
-                Me.tgiaccaest.SelectedItem = dr(19).ToString
-                Me.tgiaccainv.SelectedItem = dr(20).ToString
-                Me.tpantest.SelectedItem = dr(21).ToString
-                Me.tpantinv.SelectedItem = dr(22).ToString
-                Me.tgiubest.SelectedItem = dr(23).ToString
-                Me.tgiubinv.SelectedItem = dr(24).ToString
-                Me.nscarpest.SelectedItem = dr(25).ToString
-                Me.nscarpinv.SelectedItem = dr(26).ToString
+                Me.tgiaccaest.SelectedItem = dr(20).ToString
+                Me.tgiaccainv.SelectedItem = dr(21).ToString
+                Me.tpantest.SelectedItem = dr(22).ToString
+                Me.tpantinv.SelectedItem = dr(23).ToString
+                Me.tgiubest.SelectedItem = dr(24).ToString
+                Me.tgiubinv.SelectedItem = dr(25).ToString
+                Me.nscarpest.SelectedItem = dr(26).ToString
+                Me.nscarpinv.SelectedItem = dr(27).ToString
 
                 ' The locked column is passed as active: True enables Save and Delete and shows
                 ' the unlocked icon.
@@ -159,7 +159,7 @@ Public Class lavoratori_edit
             outstr = "Inserire l'anagrafica"
         ElseIf Trim(newlav_cfisc.Text) <> "" And Trim(newlav_cfisc.Text).Length < 11 Then
             outstr = "Inserire il Codice fiscale correttamente"
-        ElseIf Trim(newlav_cap.Text) <> "" And newlav_cap.Text.Length <> 5 And Not IsNumeric(newlav_cap.Text) Then
+        ElseIf Trim(newlav_cap.Text) <> "" And (newlav_cap.Text.Length <> 5 Or Not IsNumeric(newlav_cap.Text)) Then
             outstr = "Inserire il C.A.P. correttamente"
         ElseIf Trim(newlav_prv.Text) <> "" And Trim(newlav_prv.Text).Length <> 2 Then
             outstr = "Inserire la Provincia correttamente"
@@ -193,7 +193,7 @@ Public Class lavoratori_edit
                 Exit Sub
             Else
                 ' A duplicate fiscal code is only a warning, and blank codes are never compared.
-                ' Column 2 of each match is listed.
+                ' The name, column 3, of each match is listed.
                 query2 = "SELECT * FROM lavoratori WHERE codfisc <> '' AND codfisc = ? AND codlavoratore <> ?"
                 Cmd2 = New OleDbCommand(query2, cn2)
                 Cmd2.Parameters.AddWithValue("?", Trim(newlav_cfisc.Text))
@@ -202,7 +202,7 @@ Public Class lavoratori_edit
                 If dr2.HasRows Then
                     Dim cfisc As String = ""
                     Do While dr2.Read
-                        cfisc &= "- " & dr2(2) & vbNewLine
+                        cfisc &= "- " & dr2(3) & vbNewLine
                     Loop
                     Dim confirm As MsgBoxResult = MsgBox("Sono già presenti lavoratori con questo Codice fiscale:" & vbNewLine & vbNewLine & cfisc & vbNewLine & "Si desidera proseguire ugualmente?", MsgBoxStyle.YesNo, "Attenzione!")
                     If confirm = MsgBoxResult.No Then

@@ -444,7 +444,7 @@ Partial Class lavoratori_new
         Me.Button2.FlatAppearance.BorderSize = 0
         Me.Button2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Button2.Image = CType(resources.GetObject("Button2.Image"), System.Drawing.Image)
-        Me.Button2.Location = New System.Drawing.Point(143, 5)
+        Me.Button2.Location = New System.Drawing.Point(51, 5)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(40, 40)
         Me.Button2.TabIndex = 15
