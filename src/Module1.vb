@@ -55,8 +55,9 @@ Module Module1
         sw.Stop()
     End Sub
     Sub enabl()
-        ' Toggles both forms off the state of home, so calls must come in pairs.
-        If home.Enabled = False Then
+        ' Toggles both forms off the opacity of home, which only this sets, so calls must come in
+        ' pairs. (Mono's ShowDialog itself disables the other forms, so Enabled cannot tell.)
+        If home.Opacity < 1 Then
             home.Enabled = True
             ordini.Enabled = True
             home.Opacity = 1

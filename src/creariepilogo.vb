@@ -207,7 +207,7 @@ Public Class creariepilogo
 
         dbConnection.Close()
 
-        showPdf("ordini\ord" & currid.ToString.PadLeft(6, "0") & "_tgl.pdf")
+        showPdf("ordini/ord" & currid.ToString.PadLeft(6, "0") & "_tgl.pdf")
 
         End If
 

@@ -324,19 +324,19 @@ Public Class ordini
     End Sub
 
     Private Sub ButtonPDFazi_Click(sender As System.Object, e As System.EventArgs) Handles ButtonPDFazi.Click
-        ' For currentOrder 42 the path is "ordini\ord000042_gen.pdf", relative to the working
+        ' For currentOrder 42 the path is "ordini/ord000042_gen.pdf", relative to the working
         ' directory.
-        showPdf("ordini\ord" & currentOrder.ToString.PadLeft(6, "0") & "_gen.pdf")
+        showPdf("ordini/ord" & currentOrder.ToString.PadLeft(6, "0") & "_gen.pdf")
     End Sub
 
     Private Sub ButtonPDFlav_Click(sender As System.Object, e As System.EventArgs) Handles ButtonPDFlav.Click
-        showPdf("ordini\ord" & currentOrder.ToString.PadLeft(6, "0") & "_sch.pdf")
+        showPdf("ordini/ord" & currentOrder.ToString.PadLeft(6, "0") & "_sch.pdf")
     End Sub
 
     Private Sub buttonTXT_Click(sender As System.Object, e As System.EventArgs) Handles buttonTXT.Click
         Dim openNoTEPad As New Process
         With openNoTEPad.StartInfo
-            .Arguments = "ordini\ord" & currentOrder.ToString.PadLeft(6, "0") & "_trac.txt"
+            .Arguments = "ordini/ord" & currentOrder.ToString.PadLeft(6, "0") & "_trac.txt"
             .UseShellExecute = True
             .WindowStyle = ProcessWindowStyle.Normal
             .FileName = "notepad.exe"

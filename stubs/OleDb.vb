@@ -87,8 +87,9 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         ''' <summary>
-        ''' Rewrites Access's own forms into SQLite's: DELETE * FROM, and the multi-table
-        ''' UPDATE a, b SET a.x = b.x WHERE ... that SQLite writes as UPDATE a SET x = b.x FROM b WHERE ...
+        ''' Rewrites Access's own forms into SQLite's: DELETE * FROM, the multi-table
+        ''' UPDATE a, b SET a.x = b.x WHERE ... that SQLite writes as UPDATE a SET x = b.x FROM b WHERE ...,
+        ''' and a comparison in ORDER BY, which sorts as Jet's True (-1).
         ''' </summary>
         Friend Shared Function ToSqlite(ByVal jet As String) As String
             Dim sql As String = Regex.Replace(jet, "^\s*DELETE\s+\*\s+FROM\b", "DELETE FROM", RegexOptions.IgnoreCase)
@@ -98,6 +99,8 @@ Namespace Global.System.Data.OleDb
                 Dim assignments As String = Regex.Replace(multi.Groups(3).Value, "(^|,)\s*" & target & "\.(\w+)\s*=", "$1$2 =", RegexOptions.IgnoreCase)
                 sql = "UPDATE " & target & " SET " & assignments & " FROM " & multi.Groups(2).Value & " WHERE " & multi.Groups(4).Value
             End If
+            ' Jet's True is -1, so ORDER BY descrizione = 'x' puts the matching rows first.
+            sql = Regex.Replace(sql, "(ORDER BY\s+)([\w.]+\s*=\s*'(?:[^']|'')*')", "$1-($2)", RegexOptions.IgnoreCase)
             Return sql
         End Function
 
@@ -164,21 +167,24 @@ Namespace Global.System.Data.OleDb
             For i As Integer = 0 To reader.FieldCount - 1
                 names.Add(reader.GetName(i))
             Next
-            Dim duplicated As Boolean = False
-            For Each name As String In names
-                If names.FindAll(Function(n) n.Equals(name, StringComparison.OrdinalIgnoreCase)).Count > 1 Then duplicated = True
+            ' SQLite itself marks some repeated names with ":1", ":2"; those take back the name of
+            ' their column.
+            Dim schema As DataTable = Nothing
+            For i As Integer = 0 To names.Count - 1
+                If names(i).Contains(":") Then
+                    If schema Is Nothing Then schema = reader.GetSchemaTable()
+                    names(i) = Convert.ToString(schema.Rows(i)("BaseColumnName"))
+                End If
             Next
-            If duplicated Then
-                Dim schema As DataTable = reader.GetSchemaTable()
-                Dim original As New List(Of String)(names)
-                For i As Integer = 0 To names.Count - 1
-                    Dim name As String = original(i)
+            Dim original As New List(Of String)(names)
+            For i As Integer = 0 To names.Count - 1
+                Dim name As String = original(i)
+                If original.FindAll(Function(n) n.Equals(name, StringComparison.OrdinalIgnoreCase)).Count > 1 Then
+                    If schema Is Nothing Then schema = reader.GetSchemaTable()
                     Dim table As String = Convert.ToString(schema.Rows(i)("BaseTableName"))
-                    If table <> "" AndAlso original.FindAll(Function(n) n.Equals(name, StringComparison.OrdinalIgnoreCase)).Count > 1 Then
-                        names(i) = table & "." & name
-                    End If
-                Next
-            End If
+                    If table <> "" Then names(i) = table & "." & name
+                End If
+            Next
             While reader.Read()
                 Dim values(reader.FieldCount - 1) As Object
                 reader.GetValues(values)

@@ -21,12 +21,14 @@ Public Module Ui
 
     Private ReadOnly lavori As New System.Collections.Concurrent.BlockingCollection(Of Action)
     Private uiThread As Thread
+    Private bloccato As Boolean
 
     ''' <summary>
     ''' Runs the body on the one thread that runs every test: under Mono the timers of a new
     ''' thread that shows forms do not tick once an earlier such thread has ended.
     ''' </summary>
     Public Sub Run(ByVal body As Action)
+        If bloccato Then Throw New InvalidOperationException("An earlier test left the UI thread stuck.")
         If uiThread Is Nothing Then
             uiThread = New Thread(
                 Sub()
@@ -66,7 +68,10 @@ Public Module Ui
                     fatto.Set()
                 End Try
             End Sub)
-        fatto.WaitOne()
+        If Not fatto.WaitOne(TimeSpan.FromMinutes(2)) Then
+            bloccato = True
+            Throw New TimeoutException("The test did not end: " & String.Join(" | ", Messages))
+        End If
         If failure IsNot Nothing Then Throw New Exception(failure.ToString(), failure)
     End Sub
 
@@ -90,6 +95,15 @@ Public Module Ui
             For Each immagine As String In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "images"))
                 File.Copy(immagine, Path.Combine(immagini, Path.GetFileName(immagine)))
             Next
+        End If
+        ' The stand-ins for the programs that open the generated files (stubs/bin) come first on the
+        ' PATH, as the README's start command puts them.
+        Dim radice As String = AppDomain.CurrentDomain.BaseDirectory
+        While Not Directory.Exists(Path.Combine(radice, "stubs", "bin"))
+            radice = Path.GetDirectoryName(radice.TrimEnd(Path.DirectorySeparatorChar))
+        End While
+        If Not Environment.GetEnvironmentVariable("PATH").StartsWith(Path.Combine(radice, "stubs", "bin")) Then
+            Environment.SetEnvironmentVariable("PATH", Path.Combine(radice, "stubs", "bin") & ":" & Environment.GetEnvironmentVariable("PATH"))
         End If
         vestiario.files_path = ""
         Messages = New List(Of String)
@@ -137,7 +151,9 @@ Public Module Ui
 
     ''' <summary>Selects a row of a list as a click does.</summary>
     Public Sub Seleziona(ByVal grid As DataGridView, ByVal riga As Integer)
+        grid.ClearSelection()
         grid.CurrentCell = grid.Rows(riga).Cells(0)
+        grid.Rows(riga).Selected = True
     End Sub
 
     Public Function Sql(ByVal query As String) As DataTable
