@@ -27,6 +27,11 @@ Module print
         Dim titolo As New Font("Arial", 12, FontStyle.Bold)
         Dim altezzaRiga As Single = grassetto.GetHeight(e.Graphics) + 4
         Dim area As Rectangle = e.MarginBounds
+        ' Under Mono the printer's Graphics takes its units as points (1/72 inch) while the page
+        ' bounds are in hundredths of an inch: the scale maps the ones onto the others.
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso Not CType(sender, PrintDocument).PrintController.IsPreview Then
+            e.Graphics.ScaleTransform(0.72F, 0.72F)
+        End If
         Dim y As Single = area.Top
 
         ' Ogni colonna è larga quanto il suo testo più lungo; se non stanno nella pagina si

@@ -115,6 +115,8 @@ Public Module Ui
     End Sub
 
     Private Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
+        ' The program follows its modal windows when idle; a test may act before that comes.
+        vestiario.My.MyApplication.seguiFinestreModali(Nothing, Nothing)
         For Each form As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not form.Visible OrElse Not form.Modal OrElse Equals(form.Tag, "seen") Then Continue For
             form.Tag = "seen"
