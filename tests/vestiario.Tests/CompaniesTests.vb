@@ -151,12 +151,7 @@ Public Class CompaniesTests
                             ordini.Button1.PerformClick()
                             ordini.Button2.PerformClick()
                         ElseIf TypeOf form Is PrintPreviewDialog Then
-                            Dim anteprima = CType(form, PrintPreviewDialog)
-                            Dim controller As New Drawing.Printing.PreviewPrintController()
-                            anteprima.Document.PrintController = controller
-                            anteprima.Document.Print()
-                            pagine = controller.GetPreviewPageInfo().Length
-                            anteprima.Close()
+                            pagine = Ui.PagineAnteprima(CType(form, PrintPreviewDialog))
                         End If
                     End Sub
                 imprese.impreseEdit.PerformClick()

@@ -158,6 +158,15 @@ Public Module Ui
         grid.Rows(riga).Selected = True
     End Sub
 
+    ''' <summary>The pages of a print preview, printed again through its document; the preview closes.</summary>
+    Public Function PagineAnteprima(ByVal anteprima As PrintPreviewDialog) As Integer
+        Dim controller As New Drawing.Printing.PreviewPrintController()
+        anteprima.Document.PrintController = controller
+        anteprima.Document.Print()
+        anteprima.Close()
+        Return controller.GetPreviewPageInfo().Length
+    End Function
+
     Public Function Sql(ByVal query As String) As DataTable
         Using cn As New SqliteConnection("Data Source=" & Path.Combine(Folder, "db.mdb"))
             cn.Open()
