@@ -53,7 +53,8 @@ Public Class CompaniesTests
             Sub()
                 Ui.Sql("INSERT INTO tipoimpresa VALUES ('1', 'Artigiana')")
                 Aggiungi(101, "ALFA SRL", "12345678901")
-                Dim imprese = ApriImprese(1)
+                Aggiungi(102, "BETA SPA")
+                Dim imprese = ApriImprese(2)
                 Ui.OnDialog =
                     Sub(form)
                         Dim modifica = CType(form, vestiario.imprese_edit)
@@ -62,13 +63,20 @@ Public Class CompaniesTests
                         modifica.buttonLocked.PerformClick()
                         Assert.True(modifica.buttonSave.Enabled And modifica.buttonDel.Enabled)
                         Assert.Equal(True, Ui.Sql("SELECT locked FROM imprese").Rows(0)(0))
-                        modifica.newimp_cod.Text = "111"
-                        modifica.newimp_anagr.Text = "ALFA NUOVA SRL"
-                        modifica.buttonSave.PerformClick()
+                        Dim campi() As TextBox = {modifica.newimp_cod, modifica.newimp_anagr, modifica.newimp_piva, modifica.newimp_cfisc, modifica.newimp_cap, modifica.newimp_prv}
+                        Dim buoni() As String = {"111", "ALFA NUOVA SRL", "12345678901", "", "", ""}
+                        For Each prova As String() In {({"0", "abc"}), ({"0", "0"}), ({"1", " "}), ({"2", "123"}), ({"3", "ABC"}), ({"4", "123"}), ({"5", "MIL"}), ({"0", "102"}), ({"9", ""})}
+                            For i As Integer = 0 To campi.Length - 1
+                                campi(i).Text = If(i = CInt(prova(0)), prova(1), buoni(i))
+                            Next
+                            modifica.buttonSave.PerformClick()
+                        Next
                     End Sub
                 imprese.impreseEdit.PerformClick()
+                Assert.Equal({"Codice deve essere un numero", "Codice deve essere maggiore di zero", "Inserire l'anagrafica", "Inserire la Partita IVA correttamente",
+                              "Inserire il Codice fiscale correttamente", "Inserire il C.A.P. correttamente", "Inserire la Provincia correttamente", "Il codice inserito è già utilizzato!"}, Ui.Messages)
 
-                Assert.Equal({111, "ALFA NUOVA SRL", "1", "00", True}, Ui.Sql("SELECT codimpresa, anagrafica, idtipoimp, idsospensione, locked FROM imprese").Rows(0).ItemArray)
+                Assert.Equal({111, "ALFA NUOVA SRL", "1", "00", True}, Ui.Sql("SELECT codimpresa, anagrafica, idtipoimp, idsospensione, locked FROM imprese WHERE anagrafica LIKE 'ALFA%'").Rows(0).ItemArray)
                 Assert.Equal("ALFA NUOVA SRL", imprese.impreseList.Rows(0).Cells(1).Value)
             End Sub)
     End Sub
