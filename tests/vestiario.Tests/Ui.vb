@@ -5,11 +5,11 @@ Imports Mono.Data.Sqlite
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Runs a test body as the program runs: on a thread of its own (the program's default form
-''' instances belong to a thread), in an Italian culture, in a new working folder with an ordini
-''' folder and a database made from db.sql. The message boxes that the program shows are read and
-''' answered from Replies (OK when it is empty); a dialog form that the program opens modally is
-''' handed to the test's OnDialog.
+''' Runs a test body as the program runs: on the thread that shows the program's forms (their
+''' default instances belong to it), in an Italian culture, in a new working folder with an ordini
+''' folder and a database made from db.sql. The message boxes that the program shows are read
+''' into Messages and answered: a question from Replies (No when it is empty), the others OK; a
+''' dialog form that the program opens modally is handed to the test's OnDialog.
 ''' </summary>
 Public Module Ui
     Public Folder As String
@@ -65,6 +65,11 @@ Public Module Ui
                     For Each form As Form In Application.OpenForms.Cast(Of Form).ToList()
                         form.Dispose()
                     Next
+                    Environment.CurrentDirectory = Path.GetTempPath()
+                    Try
+                        Directory.Delete(Folder, True)
+                    Catch ex As IOException
+                    End Try
                     fatto.Set()
                 End Try
             End Sub)
