@@ -18,8 +18,6 @@ Namespace Global.System.Data.OleDb
     End Class
 
     Public Class OleDbConnection
-        Implements Global.System.IDisposable
-
         Private ReadOnly connectionString As String
         Friend sqlite As SqliteConnection
 
@@ -60,10 +58,6 @@ Namespace Global.System.Data.OleDb
                 sqlite.Close()
                 sqlite = Nothing
             End If
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            Close()
         End Sub
     End Class
 

@@ -93,7 +93,7 @@ Public Class CompaniesTests
                 Ui.Replies.Enqueue(MsgBoxResult.Yes)
                 imprese.impreseDel.PerformClick()
                 Assert.Equal("Proseguire con l'eliminazione di BETA SPA?", Ui.Messages(0))
-                Assert.Equal({"ALFA SRL", "GAMMA SNC"}, imprese.impreseList.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(1).Value))
+                Assert.Equal({"ALFA SRL", "GAMMA SNC"}, Ui.Celle(imprese.impreseList, 1))
                 Assert.Equal("Imprese presenti: 2", imprese.impreseStatusLabel.Text)
 
                 Ui.Sql("UPDATE imprese SET locked = TRUE WHERE codimpresa = 103")
@@ -101,8 +101,8 @@ Public Class CompaniesTests
                 Ui.Replies.Enqueue(MsgBoxResult.Yes)
                 Ui.OnDialog = Sub(form) CType(form, vestiario.imprese_edit).buttonDel.PerformClick()
                 imprese.impreseEdit.PerformClick()
-                Assert.Equal({101}, Ui.Sql("SELECT codimpresa FROM imprese").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
-                Assert.Equal({"ALFA SRL"}, imprese.impreseList.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(1).Value))
+                Assert.Equal({101}, Ui.Valori("SELECT codimpresa FROM imprese"))
+                Assert.Equal({"ALFA SRL"}, Ui.Celle(imprese.impreseList, 1))
             End Sub)
     End Sub
 

@@ -52,12 +52,12 @@ Public Class DatabaseTests
                 Ui.WaitFor(Function() Ui.Sql("SELECT * FROM lavoratori").Rows.Count = 3)
                 Ui.WaitFor(Function() Not vestiario.My.MyProject.Forms.importa.Visible)
 
-                Assert.Equal({"ALFA SRL", "BETA NUOVA SPA", "GAMMA SNC"}, Ui.Sql("SELECT anagrafica FROM imprese ORDER BY codimpresa").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+                Assert.Equal({"ALFA SRL", "BETA NUOVA SPA", "GAMMA SNC"}, Ui.Valori("SELECT anagrafica FROM imprese ORDER BY codimpresa"))
                 Dim lav As DataTable = Ui.Sql("SELECT codimpresa, updated FROM lavoratori ORDER BY codlavoratore")
                 Assert.Equal({102, True}, lav.Rows(0).ItemArray)
                 Assert.Equal({102, False}, lav.Rows(1).ItemArray)
                 Assert.Equal({103, False}, lav.Rows(2).ItemArray)
-                Assert.Equal({54, 46}, Ui.Sql("SELECT tgiaccaest FROM taglie ORDER BY codlavoratore").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+                Assert.Equal({54, 46}, Ui.Valori("SELECT tgiaccaest FROM taglie ORDER BY codlavoratore"))
             End Sub)
     End Sub
 

@@ -87,7 +87,7 @@ Public Class OrdersTests
                         End Sub
                     ordini.ordiniAdd.PerformClick()
                 Next
-                Assert.Equal({anno & "E1", anno & "E2", anno & "I1"}, Ui.Sql("SELECT anno || stagione || ordn FROM ordini ORDER BY idordine").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+                Assert.Equal({anno & "E1", anno & "E2", anno & "I1"}, Ui.Valori("SELECT anno || stagione || ordn FROM ordini ORDER BY idordine"))
                 Dim annoNodo As TreeNode = ordini.ordiniTree.Nodes(anno.ToString)
                 Assert.Equal({"stagione estiva", "stagione invernale"}, annoNodo.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text))
                 Assert.Equal({"1° ordine", "2° ordine"}, annoNodo.Nodes("E").Nodes.Cast(Of TreeNode).Select(Function(n) n.Text))
@@ -155,8 +155,8 @@ Public Class OrdersTests
                         nuovo.lavoratoriAdd.PerformClick()
                     End Sub
                 ordini.addArticoli.PerformClick()
-                Assert.Equal({"01|1|GE01", "02|1|GE01", "98|0|OM01"}, Ui.Sql("SELECT idlavoro || '|' || idcapoabb || '|' || codarticolo FROM articoli ORDER BY codarticolo, idlavoro").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
-                Assert.Equal({"Omaggio", "Muratore", "Meccanico"}, ordini.articoliList.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(1).Value))
+                Assert.Equal({"01|1|GE01", "02|1|GE01", "98|0|OM01"}, Ui.Valori("SELECT idlavoro || '|' || idcapoabb || '|' || codarticolo FROM articoli ORDER BY codarticolo, idlavoro"))
+                Assert.Equal({"Omaggio", "Muratore", "Meccanico"}, Ui.Celle(ordini.articoliList, 1))
 
                 Ui.Seleziona(ordini.articoliList, 1)
                 Ui.OnDialog =
@@ -170,13 +170,13 @@ Public Class OrdersTests
                         modifica.lavoratoriAdd.PerformClick()
                     End Sub
                 ordini.editArticoli.PerformClick()
-                Assert.Equal({"01|1|GIACCA LEGGERA", "04|1|GIACCA LEGGERA"}, Ui.Sql("SELECT idlavoro || '|' || idcapoabb || '|' || descrizione FROM articoli WHERE codarticolo = 'GE01' ORDER BY idlavoro").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+                Assert.Equal({"01|1|GIACCA LEGGERA", "04|1|GIACCA LEGGERA"}, Ui.Valori("SELECT idlavoro || '|' || idcapoabb || '|' || descrizione FROM articoli WHERE codarticolo = 'GE01' ORDER BY idlavoro"))
 
                 Ui.Seleziona(ordini.articoliList, 0)
                 Ui.Replies.Enqueue(MsgBoxResult.Yes)
                 ordini.delArticoli.PerformClick()
                 Assert.Equal("Proseguire con l'eliminazione di Giacca per Stradale?", Ui.Messages.Last())
-                Assert.Equal({"Muratore", "Omaggio"}, ordini.articoliList.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(1).Value))
+                Assert.Equal({"Muratore", "Omaggio"}, Ui.Celle(ordini.articoliList, 1))
                 Assert.Equal(2, Ui.Sql("SELECT * FROM articoli").Rows.Count)
 
                 Ui.Sql("INSERT INTO ordinigen (codimpresa, anagrafica, idordine, tipo, t5, totale, codarticolo) VALUES (101, 'ALFA SRL', " & id & ", 'VES', 3, 3, 'GE01'), (102, 'BETA SPA', " & id & ", 'VES', 2, 2, 'GE01')")
@@ -198,9 +198,9 @@ Public Class OrdersTests
                 Genera(ordini)
                 Assert.Equal("Ordine generato con sucesso", Ui.Messages.Last())
                 Assert.Equal({"1000 GE01 48 VES", "1000 OM01 0 OMG", "1000 SC01 42 CAL", "1001 GE01 44 VES", "1001 OM01 0 OMG", "1002 GE01 48 VES", "1002 OM01 0 OMG", "1002 SC01 45 CAL"},
-                             Ui.Sql("SELECT codlavoratore || ' ' || codarticolo || ' ' || taglia || ' ' || tipo FROM ordinilav JOIN articoli USING (idarticolo) ORDER BY 1").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+                             Ui.Valori("SELECT codlavoratore || ' ' || codarticolo || ' ' || taglia || ' ' || tipo FROM ordinilav JOIN articoli USING (idarticolo) ORDER BY 1"))
                 Assert.Equal({"101 GE01 0 0 1 0 1 0 0 2", "101 OM01 2 0 0 0 0 0 0 2", "101 SC01 0 0 0 0 0 0 1 1", "102 GE01 0 0 0 0 1 0 0 1", "102 OM01 1 0 0 0 0 0 0 1", "102 SC01 0 0 0 0 0 0 0 1"},
-                             Ui.Sql("SELECT codimpresa || ' ' || codarticolo || ' ' || t1 || ' ' || t2 || ' ' || t3 || ' ' || t4 || ' ' || t5 || ' ' || t6 || ' ' || t7 || ' ' || totale FROM ordinigen ORDER BY 1").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+                             Ui.Valori("SELECT codimpresa || ' ' || codarticolo || ' ' || t1 || ' ' || t2 || ' ' || t3 || ' ' || t4 || ' ' || t5 || ' ' || t6 || ' ' || t7 || ' ' || totale FROM ordinigen ORDER BY 1"))
                 Assert.Equal(1, Ui.Sql("SELECT t10 FROM ordinigen WHERE codimpresa = 102 AND codarticolo = 'SC01'").Rows(0)(0))
 
                 Dim tracciato As String = Path.Combine(Ui.Folder, "ordini", "ord" & id.ToString.PadLeft(6, "0"c) & "_trac.txt")
@@ -243,9 +243,9 @@ Public Class OrdersTests
                 Clicca(ordini, anno.ToString, "I", id.ToString)
                 Genera(ordini)
                 Assert.Equal({"1000 GB01 54", "1000 GI01 50", "1000 SC01 43", "1001 PI01 48", "1002 GB01 54", "1002 GI01 50", "1002 SC01 45"},
-                             Ui.Sql("SELECT codlavoratore || ' ' || codarticolo || ' ' || taglia FROM ordinilav JOIN articoli USING (idarticolo) ORDER BY 1").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+                             Ui.Valori("SELECT codlavoratore || ' ' || codarticolo || ' ' || taglia FROM ordinilav JOIN articoli USING (idarticolo) ORDER BY 1"))
                 Assert.Equal({"101 GB01 t8", "101 GI01 t6", "101 PI01 t5", "101 SC01 t8", "102 GB01 t8", "102 GI01 t6", "102 SC01 t10"},
-                             Ui.Sql("SELECT codimpresa || ' ' || codarticolo || ' ' || CASE 1 WHEN t5 THEN 't5' WHEN t6 THEN 't6' WHEN t8 THEN 't8' WHEN t10 THEN 't10' END FROM ordinigen ORDER BY 1").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+                             Ui.Valori("SELECT codimpresa || ' ' || codarticolo || ' ' || CASE 1 WHEN t5 THEN 't5' WHEN t6 THEN 't6' WHEN t8 THEN 't8' WHEN t10 THEN 't10' END FROM ordinigen ORDER BY 1"))
             End Sub)
     End Sub
 

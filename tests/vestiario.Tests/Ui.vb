@@ -172,6 +172,16 @@ Public Module Ui
         Return controller.GetPreviewPageInfo().Length
     End Function
 
+    ''' <summary>The first column of a query's rows.</summary>
+    Public Function Valori(ByVal query As String) As IEnumerable(Of Object)
+        Return Sql(query).Rows.Cast(Of DataRow).Select(Function(r) r(0))
+    End Function
+
+    ''' <summary>The values of one column of a list, row by row.</summary>
+    Public Function Celle(ByVal grid As DataGridView, ByVal colonna As Integer) As IEnumerable(Of Object)
+        Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(colonna).Value)
+    End Function
+
     Public Function Sql(ByVal query As String) As DataTable
         Using cn As New SqliteConnection("Data Source=" & Path.Combine(Folder, "db.mdb"))
             cn.Open()

@@ -136,7 +136,7 @@ Public Class WorkersTests
                 Ui.Replies.Enqueue(MsgBoxResult.Yes)
                 lavoratori.lavoratoriDel.PerformClick()
                 Assert.Equal("Proseguire con l'eliminazione di VERDI LUIGI?", Ui.Messages(0))
-                Assert.Equal({"ROSSI MARIO", "BIANCHI LUCA"}, lavoratori.lavoratoriList.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(1).Value))
+                Assert.Equal({"ROSSI MARIO", "BIANCHI LUCA"}, Ui.Celle(lavoratori.lavoratoriList, 1))
                 Assert.Equal("Lavoratori presenti: 2", lavoratori.lavoratoriStatusLabel.Text)
 
                 Ui.Sql("UPDATE lavoratori SET locked = TRUE")
@@ -144,9 +144,9 @@ Public Class WorkersTests
                 Ui.Replies.Enqueue(MsgBoxResult.Yes)
                 Ui.OnDialog = Sub(form) CType(form, vestiario.lavoratori_edit).buttonDel.PerformClick()
                 lavoratori.lavoratoriEdit.PerformClick()
-                Assert.Equal({1000}, Ui.Sql("SELECT codlavoratore FROM lavoratori").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
-                Assert.Equal({1000}, Ui.Sql("SELECT codlavoratore FROM taglie").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
-                Assert.Equal({"ROSSI MARIO"}, lavoratori.lavoratoriList.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(1).Value))
+                Assert.Equal({1000}, Ui.Valori("SELECT codlavoratore FROM lavoratori"))
+                Assert.Equal({1000}, Ui.Valori("SELECT codlavoratore FROM taglie"))
+                Assert.Equal({"ROSSI MARIO"}, Ui.Celle(lavoratori.lavoratoriList, 1))
             End Sub)
     End Sub
 
@@ -165,7 +165,7 @@ Public Class WorkersTests
                 Assert.Equal(2, lavoratori.lavoratoriList.RowCount)
                 ricerca.impsearch_piva.Text = "B02"
                 ricerca.btn_searchimp.PerformClick()
-                Assert.Equal({"ROSSI LUCA"}, lavoratori.lavoratoriList.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(1).Value))
+                Assert.Equal({"ROSSI LUCA"}, Ui.Celle(lavoratori.lavoratoriList, 1))
                 ricerca.Button2.PerformClick()
                 Assert.Equal(3, lavoratori.lavoratoriList.RowCount)
             End Sub)
