@@ -416,6 +416,8 @@ Public Class creaordine
             Dim Footer As Image = Image.GetInstance(Application.StartupPath & "\images\footer.gif")
             Footer.ScaleAbsolute(557, 68)
             Dim evento As New itsEvents
+            ' The first page has no header, in every generation of the session.
+            header_ragsoc = ""
 
             docwr.PageEvent = evento
 
@@ -537,6 +539,7 @@ Public Class creaordine
                 importProgress.Value = Val(importProgress.Value) + 1
             End While
             addMateriale(tableLavoratore, table, doc, doc2, docwr)
+            addFooter(doc, Footer)
 
             doc.Close()
             doc2.Close()

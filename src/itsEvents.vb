@@ -50,6 +50,9 @@ Public Class itsEvents
         miafrase = New Phrase(creaordine.header_indirizzo, myFont)
         cell = New PdfPCell(miafrase)
         cell.Border = 0
+        ' The served PDF library does not stretch the spanned rows to the detail cell's five
+        ' lines: the address row is made tall enough for the last ones.
+        cell.MinimumHeight = 17
         table2.AddCell(cell)
 
         doc.Add(table2)

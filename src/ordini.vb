@@ -102,7 +102,7 @@ Public Class ordini
                 dr = cmd.ExecuteReader
                 If dr.RecordsAffected = 1 Then
                     Me.Cursor = Cursors.WaitCursor
-                    CType(articoliList.CurrentRow.DataBoundItem, DataRowView).Delete()
+                    CType(articoliList.SelectedRows(0).DataBoundItem, DataRowView).Delete()
                     impreseStatusLabel.Text = "Articoli in questo ordine: " & articoliList.RowCount
                     Me.Cursor = Cursors.Default
                     ' Removing an article also drops the order's ordinilav and ordinigen rows and
@@ -206,9 +206,11 @@ Public Class ordini
     Public Sub populateOrdini()
         Dim CodArticolo As String = ""
 
-        ' The first row is selected so that the codice cell below has a value.
+        ' The first row is selected so that the codice cell below has a value; Mono keeps the rows
+        ' selected before unless they are cleared.
         If Not articoliList.Focused And articoliList.RowCount > 0 Then
             articoliList.Focus()
+            articoliList.ClearSelection()
             articoliList.Rows(0).Selected = True
         End If
         If articoliList.RowCount > 0 Then
@@ -264,6 +266,8 @@ Public Class ordini
     End Sub
 
     Private Sub articoliList_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles articoliList.CellClick
+        ' Under Mono a click does not focus the grid, and populateOrdini would go back to row 0.
+        articoliList.Focus()
         populateOrdini()
     End Sub
 

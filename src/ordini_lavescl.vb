@@ -44,7 +44,7 @@ Public Class ordini_lavescl
 
 
         print.tabellaDaStampare = lavesclListPrint
-        print.printHeader = "Imprese presenti nell'ordine"
+        print.printHeader = "Elenco lavoratori esclusi dall'ordine"
 
         Dim finestra As New PrintDialog
         finestra.Document = doc

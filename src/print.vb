@@ -27,9 +27,11 @@ Module print
         Dim titolo As New Font("Arial", 12, FontStyle.Bold)
         Dim altezzaRiga As Single = grassetto.GetHeight(e.Graphics) + 4
         Dim area As Rectangle = e.MarginBounds
-        ' Under Mono the printer's Graphics takes its units as points (1/72 inch) while the page
-        ' bounds are in hundredths of an inch: the scale maps the ones onto the others.
+        ' Under Mono the printer's Graphics draws text in points (1/72 inch) while the page bounds
+        ' are in hundredths of an inch: the scale maps the ones onto the others. The same Graphics
+        ' serves every page and keeps its transform, so each page starts again from none.
         If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso Not CType(sender, PrintDocument).PrintController.IsPreview Then
+            e.Graphics.ResetTransform()
             e.Graphics.ScaleTransform(0.72F, 0.72F)
         End If
         Dim y As Single = area.Top
@@ -58,7 +60,11 @@ Module print
             x += larghezze(i)
         Next
         y += altezzaRiga
+        ' Under Mono's printer lines take the page unit on their own: the rule goes without the scale.
+        Dim scala As Drawing2D.Matrix = e.Graphics.Transform
+        e.Graphics.ResetTransform()
         e.Graphics.DrawLine(Pens.Black, area.Left, y, area.Right, y)
+        e.Graphics.Transform = scala
         y += 2
 
         While rigaCorrente < tabellaDaStampare.Rows.Count

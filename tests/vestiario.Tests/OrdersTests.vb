@@ -23,6 +23,19 @@ Public Class OrdersTests
         GetType(TreeView).GetMethod("OnNodeMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ordini.ordiniTree, {New TreeNodeMouseClickEventArgs(nodo, MouseButtons.Left, 1, 0, 0)})
     End Sub
 
+    ''' <summary>A click on a row of a list, as the mouse gives it under Mono: the list does not take the focus.</summary>
+    Private Shared Sub Clic(ByVal lista As DataGridView, ByVal riga As Integer)
+        Dim cella As Drawing.Rectangle = lista.GetCellDisplayRectangle(1, riga, False)
+        Dim mouse As New MouseEventArgs(MouseButtons.Left, 1, cella.X + 2, cella.Y + 2, 0)
+        GetType(DataGridView).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(lista, {mouse})
+        GetType(DataGridView).GetMethod("OnMouseUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(lista, {mouse})
+    End Sub
+
+    ''' <summary>The company totals that the orders screen shows.</summary>
+    Private Shared Function Totali(ByVal ordini As vestiario.ordini) As IEnumerable(Of String)
+        Return ordini.ordiniList.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value) & " " & CStr(r.Cells(1).Value))
+    End Function
+
     Private Shared Function Ordine(ByVal stagione As String, ByVal ParamArray articoli() As String) As Integer
         Ui.Sql("INSERT INTO ordini (anno, stagione, ordn) VALUES (" & anno & ", '" & stagione & "', 1)")
         Dim id As Integer = CInt(Ui.Sql("SELECT MAX(idordine) FROM ordini").Rows(0)(0))
@@ -62,13 +75,14 @@ Public Class OrdersTests
         ordini.buttonGenOrder.PerformClick()
     End Sub
 
-    Private Shared Function TestoPdf(ByVal file As String) As String
+    ''' <summary>The content of each page of a generated PDF: its text as (text) Tj, its images as /name Do.</summary>
+    Private Shared Function PaginePdf(ByVal file As String) As String()
         Dim reader As New iTextSharp.text.pdf.PdfReader(Path.Combine(Ui.Folder, "ordini", file))
-        Dim testo As New StringBuilder()
-        For pagina As Integer = 1 To reader.NumberOfPages
-            testo.Append(Encoding.GetEncoding(1252).GetString(reader.GetPageContent(pagina)))
-        Next
-        Return testo.ToString()
+        Return Enumerable.Range(1, reader.NumberOfPages).Select(Function(pagina) Encoding.GetEncoding(1252).GetString(reader.GetPageContent(pagina))).ToArray()
+    End Function
+
+    Private Shared Function TestoPdf(ByVal file As String) As String
+        Return String.Concat(PaginePdf(file))
     End Function
 
     <Fact>
@@ -172,18 +186,30 @@ Public Class OrdersTests
                 ordini.editArticoli.PerformClick()
                 Assert.Equal({"01|1|GIACCA LEGGERA", "04|1|GIACCA LEGGERA"}, Ui.Valori("SELECT idlavoro || '|' || idcapoabb || '|' || descrizione FROM articoli WHERE codarticolo = 'GE01' ORDER BY idlavoro"))
 
-                Ui.Seleziona(ordini.articoliList, 0)
+                Assert.Equal({"Stradale", "Muratore", "Omaggio"}, Ui.Celle(ordini.articoliList, 1))
+
+                ' One click on an article, with the focus elsewhere, shows its own companies and totals.
+                Ui.Sql("INSERT INTO ordinigen (codimpresa, anagrafica, idordine, tipo, t5, totale, codarticolo) VALUES (101, 'ALFA SRL', " & id & ", 'VES', 3, 3, 'GE01'), (102, 'BETA SPA', " & id & ", 'VES', 2, 2, 'GE01'), (101, 'ALFA SRL', " & id & ", 'OMG', 1, 1, 'OM01')")
+                ordini.ordiniTree.Focus()
+                Clic(ordini.articoliList, 2)
+                Assert.Equal({"ALFA SRL 1"}, Totali(ordini))
+                Clic(ordini.articoliList, 1)
+                Assert.Equal({"ALFA SRL 3", "BETA SPA 2"}, Totali(ordini))
+                Assert.True(ordini.ButtonPDFazi.Enabled)
+
+                ' After a delete one article stays selected, and the next delete takes that one.
+                ' The button takes the focus, as a click on it does.
+                ordini.delArticoli.Focus()
+                Ui.Replies.Enqueue(MsgBoxResult.Yes)
+                ordini.delArticoli.PerformClick()
+                Assert.Equal("Proseguire con l'eliminazione di Giacca per Muratore?", Ui.Messages.Last())
+                Assert.Equal({"Stradale", "Omaggio"}, Ui.Celle(ordini.articoliList, 1))
+                Assert.Single(ordini.articoliList.SelectedRows.Cast(Of DataGridViewRow))
                 Ui.Replies.Enqueue(MsgBoxResult.Yes)
                 ordini.delArticoli.PerformClick()
                 Assert.Equal("Proseguire con l'eliminazione di Giacca per Stradale?", Ui.Messages.Last())
-                Assert.Equal({"Muratore", "Omaggio"}, Ui.Celle(ordini.articoliList, 1))
-                Assert.Equal(2, Ui.Sql("SELECT * FROM articoli").Rows.Count)
-
-                Ui.Sql("INSERT INTO ordinigen (codimpresa, anagrafica, idordine, tipo, t5, totale, codarticolo) VALUES (101, 'ALFA SRL', " & id & ", 'VES', 3, 3, 'GE01'), (102, 'BETA SPA', " & id & ", 'VES', 2, 2, 'GE01')")
-                Ui.Seleziona(ordini.articoliList, 0)
-                GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ordini.articoliList, {New DataGridViewCellEventArgs(0, 0)})
-                Assert.Equal({"ALFA SRL 3", "BETA SPA 2"}, ordini.ordiniList.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value & " " & r.Cells(1).Value))
-                Assert.True(ordini.ButtonPDFazi.Enabled)
+                Assert.Equal({"Omaggio"}, Ui.Celle(ordini.articoliList, 1))
+                Assert.Equal({"OM01"}, Ui.Valori("SELECT codarticolo FROM articoli"))
             End Sub)
     End Sub
 
@@ -195,8 +221,12 @@ Public Class OrdersTests
                 Dim id As Integer = Ordine("E", "01|1|GIACCA ESTIVA|GE01", "02|1|GIACCA ESTIVA|GE01", "01|4|SCARPA ESTIVA|SC01", "98|0|CAPPELLINO|OM01")
                 Dim ordini = ApriOrdini()
                 Clicca(ordini, anno.ToString, "E", id.ToString)
+                Ui.Seleziona(ordini.articoliList, 2)
                 Genera(ordini)
                 Assert.Equal("Ordine generato con sucesso", Ui.Messages.Last())
+                ' One article stays selected, and the company totals are its own.
+                Dim scelto As DataGridViewRow = Assert.Single(ordini.articoliList.SelectedRows.Cast(Of DataGridViewRow))
+                Assert.Equal(Ui.Valori("SELECT anagrafica || ' ' || totale FROM ordinigen WHERE codarticolo = '" & scelto.Cells(3).Value & "' ORDER BY anagrafica").Cast(Of String), Totali(ordini))
                 Assert.Equal({"1000 GE01 48 VES", "1000 OM01 0 OMG", "1000 SC01 42 CAL", "1001 GE01 44 VES", "1001 OM01 0 OMG", "1002 GE01 48 VES", "1002 OM01 0 OMG", "1002 SC01 45 CAL"},
                              Ui.Valori("SELECT codlavoratore || ' ' || codarticolo || ' ' || taglia || ' ' || tipo FROM ordinilav JOIN articoli USING (idarticolo) ORDER BY 1"))
                 Assert.Equal({"101 GE01 0 0 1 0 1 0 0 2", "101 OM01 2 0 0 0 0 0 0 2", "101 SC01 0 0 0 0 0 0 1 1", "102 GE01 0 0 0 0 1 0 0 1", "102 OM01 1 0 0 0 0 0 0 1", "102 SC01 0 0 0 0 0 0 0 1"},
@@ -213,8 +243,13 @@ Public Class OrdersTests
                 Assert.StartsWith("A0000102BETA SPA", righe(4))
                 Assert.Equal(8, righe.Length)
 
-                Dim aziende As String = TestoPdf("ord" & id.ToString.PadLeft(6, "0"c) & "_gen.pdf")
+                Dim pagineAziende() As String = PaginePdf("ord" & id.ToString.PadLeft(6, "0"c) & "_gen.pdf")
+                Dim aziende As String = String.Concat(pagineAziende)
                 Assert.Contains("(ALFA SRL)", aziende)
+                Assert.Contains("(Ordine Stag. n: 1)", aziende)
+                ' Each company's page, the last one's too, carries the footer image.
+                Assert.Equal(3, pagineAziende.Length)
+                Assert.All(pagineAziende.Skip(1), Sub(p) Assert.Contains(" Do Q", p))
                 Assert.Contains("(BETA SPA)", aziende)
                 Assert.Contains("(ROSSI MARIO)", aziende)
                 Assert.Contains("(tgl. 42)", aziende)
@@ -230,6 +265,8 @@ Public Class OrdersTests
                 Genera(ordini)
                 Assert.Equal(8, File.ReadAllLines(tracciato).Length)
                 Assert.Equal(8, Ui.Sql("SELECT * FROM ordinilav").Rows.Count)
+                ' The first page has no header, though the last generation ended on BETA SPA.
+                Assert.DoesNotContain("Spedizione", PaginePdf("ord" & id.ToString.PadLeft(6, "0"c) & "_gen.pdf")(0))
             End Sub)
     End Sub
 
@@ -282,6 +319,8 @@ Public Class OrdersTests
                         ElseIf TypeOf form Is vestiario.ordini_lavescl Then
                             Dim esclusi = CType(form, vestiario.ordini_lavescl)
                             Assert.Equal({1005, 1004, 1003}, esclusi.lavesclListPrint.Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells(0).Value)))
+                            Dim stampa As String = Ui.Esegui("pdftotext", "-layout """ & Ui.Stampa(esclusi.Button1) & """ -")
+                            Assert.StartsWith("Elenco lavoratori esclusi dall'ordine", stampa.TrimStart())
                             esclusi.Button2.PerformClick()
                         End If
                     End Sub

@@ -43,45 +43,70 @@ Public Class PrintTests
             End Sub)
     End Sub
 
+    ''' <summary>
+    ''' The rows of a printed page (72 dpi: a pixel a point) that a dark line crosses for more than
+    ''' half the page, each with the first and last pixel of that line.
+    ''' </summary>
+    Private Shared Function Linee(ByVal pdf As String, ByVal pagina As Integer) As List(Of Integer())
+        Dim immagine As String = Path.Combine(Ui.Folder, "pagina")
+        Ui.Esegui("pdftoppm", "-r 72 -gray -singlefile -f " & pagina & " -l " & pagina & " """ & pdf & """ """ & immagine & """")
+        Dim dati() As Byte = File.ReadAllBytes(immagine & ".pgm")
+        ' The PGM header: P5, width, height and maximum, each followed by one blank.
+        Dim campi() As String = Text.Encoding.ASCII.GetString(dati, 0, 20).Split({" "c, ChrW(10)}, 5)
+        Dim larghezza As Integer = CInt(campi(1))
+        Dim inizio As Integer = String.Join(" ", campi.Take(4)).Length + 1
+        Dim trovate As New List(Of Integer())
+        For y As Integer = 0 To CInt(campi(2)) - 1
+            Dim primo As Integer = -1
+            For x As Integer = 0 To larghezza - 1
+                If dati(inizio + y * larghezza + x) >= 128 Then
+                    primo = -1
+                ElseIf primo < 0 Then
+                    primo = x
+                ElseIf x - primo > larghezza / 2 Then
+                    Dim ultimo As Integer = x
+                    While ultimo + 1 < larghezza AndAlso dati(inizio + y * larghezza + ultimo + 1) < 128
+                        ultimo += 1
+                    End While
+                    trovate.Add({y, primo, ultimo})
+                    Exit For
+                End If
+            Next
+        Next
+        Return trovate
+    End Function
+
     <Fact>
-    Public Sub TheListPrintedToThePdfPrinterHoldsTheHeaderAndEveryRow()
+    Public Sub TheListPrintedToThePdfPrinterHoldsTheHeaderAndEveryRowOnPagesLaidOutAlike()
         Ui.Run(
             Sub()
                 Lavoratori(150)
-                Dim cartella As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-                Dim prima As New List(Of String)(If(Directory.Exists(cartella), Directory.GetFiles(cartella, "*.pdf"), {}))
                 Dim lista = vestiario.My.MyProject.Forms.lavoratori
                 lista.Show()
                 Ui.WaitFor(Function() lista.lavoratoriStatusLabel.Text = "Lavoratori presenti: 150")
-                Ui.OnDialog =
-                    Sub(form)
-                        Dim ok As Button = Nothing
-                        Dim cerca As Action(Of Control) =
-                            Sub(c)
-                                For Each figlio As Control In c.Controls
-                                    If TypeOf figlio Is Button AndAlso figlio.Text = "OK" Then ok = CType(figlio, Button)
-                                    cerca(figlio)
-                                Next
-                            End Sub
-                        cerca(form)
-                        ok.PerformClick()
-                    End Sub
-                lista.lavoratoriPrint.PerformClick()
-
-                Dim nuovo As String = Nothing
-                Ui.WaitFor(
-                    Function()
-                        nuovo = If(Directory.Exists(cartella), Directory.GetFiles(cartella, "*.pdf").FirstOrDefault(Function(f) Not prima.Contains(f)), Nothing)
-                        Return nuovo IsNot Nothing AndAlso New FileInfo(nuovo).Length > 0 AndAlso (Now - File.GetLastWriteTime(nuovo)).TotalSeconds > 1
-                    End Function)
-                Dim pdftotext As New Process()
-                pdftotext.StartInfo = New ProcessStartInfo("pdftotext", "-layout """ & nuovo & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}
-                pdftotext.Start()
-                Dim pagine() As String = pdftotext.StandardOutput.ReadToEnd().Split(ChrW(12)).Where(Function(p) p.Trim() <> "").ToArray()
-                Assert.InRange(pagine.Length, 2, 4)
+                Dim pdf As String = Ui.Stampa(lista.lavoratoriPrint)
+                Dim pagine() As String = Ui.Esegui("pdftotext", "-layout """ & pdf & """ -").Split(ChrW(12)).Where(Function(p) p.Trim() <> "").ToArray()
+                Assert.InRange(pagine.Length, 3, 4)
                 Assert.All(pagine, Sub(p) Assert.StartsWith("Report Lavoratori", p.TrimStart()))
                 For i As Integer = 1 To 150
                     Assert.Equal(1, pagine.Sum(Function(p) If(p.Contains("LAVORATORE " & i.ToString("000")), 1, 0)))
+                Next
+
+                ' Every page has the first one's title, in the same place and size, and the rule
+                ' between the column headings and the first row, from margin to margin.
+                Dim parole = Ui.Esegui("pdftotext", "-bbox """ & pdf & """ -").Split({"<page "}, StringSplitOptions.None).Skip(1).Select(
+                    Function(p) Text.RegularExpressions.Regex.Matches(p, "xMin=""([\d.]+)"" yMin=""([\d.]+)"" xMax=""([\d.]+)"" yMax=""([\d.]+)"">([^<]*)<").Cast(Of Text.RegularExpressions.Match).Select(
+                        Function(m) New With {.Testo = m.Groups(5).Value, .Box = Enumerable.Range(1, 4).Select(Function(g) Math.Round(Double.Parse(m.Groups(g).Value, Globalization.CultureInfo.InvariantCulture))).ToArray()}).ToList()).ToList()
+                Dim titolo() As Double = parole(0).First(Function(w) w.Testo = "Report").Box
+                For pagina As Integer = 1 To parole.Count
+                    Dim testi = parole(pagina - 1)
+                    Assert.Equal(titolo, testi.First(Function(w) w.Testo = "Report").Box)
+                    Dim intestazioni As Double = testi.First(Function(w) w.Testo = "Codice").Box(3)
+                    Dim primaRiga As Double = testi.First(Function(w) w.Box(1) > intestazioni).Box(1)
+                    Dim rigo As Integer() = Assert.Single(Linee(pdf, pagina))
+                    Assert.InRange(rigo(0), intestazioni, primaRiga + 1)
+                    Assert.InRange(rigo(1), titolo(0) - 2, titolo(0) + 1)
+                    Assert.InRange(rigo(2), 595 - titolo(0) - 2, 595 - titolo(0) + 2)
                 Next
             End Sub)
     End Sub

@@ -172,6 +172,50 @@ Public Module Ui
         Return controller.GetPreviewPageInfo().Length
     End Function
 
+    ''' <summary>The PDF files that the printer (CUPS's cups-pdf) has written so far.</summary>
+    Public Function Stampati() As String()
+        Dim cartella As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Return If(Directory.Exists(cartella), Directory.GetFiles(cartella, "*.pdf"), {})
+    End Function
+
+    ''' <summary>Presses OK in the print dialog that a print button opens, and waits for the PDF that the printer writes.</summary>
+    Public Function Stampa(ByVal pulsante As Button) As String
+        Dim prima() As String = Stampati()
+        Dim ok As Button = Nothing
+        Dim cerca As Action(Of Control) =
+            Sub(c)
+                For Each figlio As Control In c.Controls
+                    If TypeOf figlio Is Button AndAlso figlio.Text = "OK" Then ok = CType(figlio, Button)
+                    cerca(figlio)
+                Next
+            End Sub
+        Dim altri As Action(Of Form) = OnDialog
+        OnDialog =
+            Sub(form)
+                cerca(form)
+                ok.PerformClick()
+                OnDialog = altri
+            End Sub
+        pulsante.PerformClick()
+        Dim nuovo As String = Nothing
+        WaitFor(
+            Function()
+                nuovo = Stampati().FirstOrDefault(Function(f) Not prima.Contains(f))
+                Return nuovo IsNot Nothing AndAlso New FileInfo(nuovo).Length > 0 AndAlso (Now - File.GetLastWriteTime(nuovo)).TotalSeconds > 1
+            End Function)
+        Return nuovo
+    End Function
+
+    ''' <summary>The output of a program that reads a file, such as pdftotext.</summary>
+    Public Function Esegui(ByVal programma As String, ByVal argomenti As String) As String
+        Dim processo As New Process()
+        processo.StartInfo = New ProcessStartInfo(programma, argomenti) With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        processo.Start()
+        Dim uscita As String = processo.StandardOutput.ReadToEnd()
+        processo.WaitForExit()
+        Return uscita
+    End Function
+
     ''' <summary>The first column of a query's rows.</summary>
     Public Function Valori(ByVal query As String) As IEnumerable(Of Object)
         Return Sql(query).Rows.Cast(Of DataRow).Select(Function(r) r(0))
