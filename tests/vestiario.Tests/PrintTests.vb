@@ -44,8 +44,8 @@ Public Class PrintTests
     End Sub
 
     ''' <summary>
-    ''' The rows of a printed page (72 dpi: a pixel a point) that a dark line crosses for more than
-    ''' half the page, each with the first and last pixel of that line.
+    ''' The rows of a printed page (72 dpi: a pixel a point) that a grey or black line crosses for
+    ''' more than half the page, each with the first and last pixel of that line.
     ''' </summary>
     Private Shared Function Linee(ByVal pdf As String, ByVal pagina As Integer) As List(Of Integer())
         Dim immagine As String = Path.Combine(Ui.Folder, "pagina")
@@ -59,16 +59,17 @@ Public Class PrintTests
         For y As Integer = 0 To CInt(campi(2)) - 1
             Dim primo As Integer = -1
             For x As Integer = 0 To larghezza - 1
-                If dati(inizio + y * larghezza + x) >= 128 Then
+                If dati(inizio + y * larghezza + x) >= 192 Then
                     primo = -1
                 ElseIf primo < 0 Then
                     primo = x
                 ElseIf x - primo > larghezza / 2 Then
                     Dim ultimo As Integer = x
-                    While ultimo + 1 < larghezza AndAlso dati(inizio + y * larghezza + ultimo + 1) < 128
+                    While ultimo + 1 < larghezza AndAlso dati(inizio + y * larghezza + ultimo + 1) < 192
                         ultimo += 1
                     End While
-                    trovate.Add({y, primo, ultimo})
+                    ' A line that falls across two pixel rows counts once.
+                    If trovate.Count = 0 OrElse trovate.Last()(0) <> y - 1 Then trovate.Add({y, primo, ultimo})
                     Exit For
                 End If
             Next
