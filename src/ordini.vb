@@ -207,9 +207,11 @@ Public Class ordini
         Dim CodArticolo As String = ""
 
         ' The first row is selected so that the codice cell below has a value; Mono keeps the rows
-        ' selected before unless they are cleared.
+        ' selected before unless they are cleared, and the current cell moves there too, so that
+        ' one click on the row that was current selects it again.
         If Not articoliList.Focused And articoliList.RowCount > 0 Then
             articoliList.Focus()
+            articoliList.CurrentCell = articoliList.Rows(0).Cells(1)
             articoliList.ClearSelection()
             articoliList.Rows(0).Selected = True
         End If

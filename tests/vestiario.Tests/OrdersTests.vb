@@ -193,6 +193,13 @@ Public Class OrdersTests
                 ordini.ordiniTree.Focus()
                 Clic(ordini.articoliList, 2)
                 Assert.Equal({"ALFA SRL 1"}, Totali(ordini))
+                ' A refused delete shows the first article; one click on the one before shows its own again.
+                ordini.delArticoli.Focus()
+                Ui.Replies.Enqueue(MsgBoxResult.No)
+                ordini.delArticoli.PerformClick()
+                Assert.Equal({"ALFA SRL 3", "BETA SPA 2"}, Totali(ordini))
+                Clic(ordini.articoliList, 2)
+                Assert.Equal({"ALFA SRL 1"}, Totali(ordini))
                 Clic(ordini.articoliList, 1)
                 Assert.Equal({"ALFA SRL 3", "BETA SPA 2"}, Totali(ordini))
                 Assert.True(ordini.ButtonPDFazi.Enabled)
