@@ -17,7 +17,7 @@ Module Module1
     Public Function SaveTextToFile(ByVal strData As String, _
                           ByVal FullPath As String, _
                           Optional ByVal append As Boolean = False, _
-                          Optional ByVal ErrInfo As String = "") As Boolean
+                          Optional ByRef ErrInfo As String = "") As Boolean
         Dim bAns As Boolean = False
         Dim objReader As System.IO.StreamWriter
 
@@ -94,7 +94,8 @@ Module Module1
 
         Dim pro As New Process
         With pro.StartInfo
-            .Arguments = pdfpath
+            ' Quoted, so a path with spaces reaches the reader as one argument.
+            .Arguments = """" & pdfpath & """"
             .UseShellExecute = True
             .WindowStyle = ProcessWindowStyle.Normal
             .FileName = "AcroRd32.exe"

@@ -156,6 +156,7 @@ Public Class articoli_edit
 
                 ' Each insert must add exactly one row, otherwise saving stops at that trade.
                 If dr.RecordsAffected <> 1 Then
+                    cn.Close()
                     MsgBox("Errore durante l'inserimento", MsgBoxStyle.Critical, "Errore!")
                     Exit Sub
                 End If

@@ -87,6 +87,7 @@ Public Class articoli_new
                 ' A row with the same order, trade and code is left as is. Saving again therefore
                 ' adds only the trades not yet present.
                 If (Not dr.Read()) Then
+                    dr.Close()
                     Me.query = "INSERT INTO articoli (idordine,idlavoro,idcapoabb,descrizione,codarticolo) VALUES (?,?,?,?,?)"
                     Cmd = New System.Data.OleDb.OleDbCommand(Me.query, cn)
                     Cmd.Parameters.AddWithValue("?", ordini.currentOrder)
@@ -98,10 +99,12 @@ Public Class articoli_new
                     ' On a failed insert the loop stops here, and rows already written for earlier
                     ' trades stay in the table.
                     If (dr.RecordsAffected <> 1) Then
+                        cn.Close()
                         MsgBox("Errore durante l'inserimento", MsgBoxStyle.Critical, "Errore!")
                         Exit Sub
                     End If
                 End If
+                dr.Close()
             Next
             cn.Close()
             Me.Cursor = Cursors.WaitCursor
@@ -125,7 +128,7 @@ Public Class articoli_new
 
     Private Sub check_omaggio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles check_omaggio.CheckedChanged
         ' Ticking the gift option clears and disables every trade and the garment list, so a save
-        ' then holds only "98" and garment code 0.
+        ' then holds only "98" and garment code 0. Unticking it enables them again.
         If (check_omaggio.Checked) Then
             check_asfaltista.Enabled = False
             check_autista.Enabled = False
@@ -143,6 +146,13 @@ Public Class articoli_new
             check_stradale.Checked = False
             idcapoabb.Enabled = False
         Else
+            check_asfaltista.Enabled = True
+            check_autista.Enabled = True
+            check_carpentiere.Enabled = True
+            check_imbianchino.Enabled = True
+            check_meccanico.Enabled = True
+            check_muratore.Enabled = True
+            check_stradale.Enabled = True
             idcapoabb.Enabled = True
         End If
 

@@ -8,6 +8,7 @@ Public Class creaordine
     Public header_ragsoc As String
     Public header_indirizzo As String
     Public header_dett As String
+    Public header_stagione As String
     Public lav_anagr, lav_mans As String
     Public lav_nasc As String
     Public lav_cod, lav_codimp As Integer
@@ -194,6 +195,7 @@ Public Class creaordine
                     command = New OleDbCommand(sql, con)
                     command.Parameters.AddWithValue("@codarticolo", dataReader1("codarticolo").ToString)
                     dataReader2 = command.ExecuteReader
+                    dataReader2.Close()
 
                     If dataReader2.RecordsAffected = 0 Then
                         sql = "INSERT INTO ordinigen (codimpresa, anagrafica,indirizzo,cap,citta,prov,idordine,tipo," & colonnaDestinazione & ",totale,codarticolo) VALUES " & _
@@ -210,12 +212,18 @@ Public Class creaordine
                         command.Parameters.AddWithValue("@tipo", dataReader1("tipo").ToString)
                         command.Parameters.AddWithValue("@codarticolo", dataReader1("codarticolo").ToString)
                         dataReader2 = command.ExecuteReader
+                        dataReader2.Close()
                     End If
 
                     importProgress.Value = Val(importProgress.Value) + 1
 
                 End While
             Else
+                ' The gift rows written for the workers go too, so the order is not taken as generated.
+                sql = "DELETE FROM ordinilav WHERE idordine = ?"
+                command = New OleDbCommand(sql, con)
+                command.Parameters.AddWithValue("@idordine", numeroOrdine)
+                command.ExecuteNonQuery()
                 con.Close()
                 stopImport("Nessun lavoratore corrispondente agli articoli inseriti nell'ordine")
                 Exit Sub
@@ -448,6 +456,7 @@ Public Class creaordine
                         header_ragsoc = dataReader("imprese.anagrafica")
                         header_indirizzo = dataReader("indirizzo") & " - " & dataReader("cap") & " " & dataReader("citta") & " (" & dataReader("prov") & ")"
                         If dataReader("stagione") = "E" Then linearichiesta = "Estate" Else linearichiesta = "Inverno"
+                        If dataReader("stagione") = "E" Then header_stagione = "estiva" Else header_stagione = "invernale"
                         header_dett = "P.Iva: " & dataReader("piva") & vbCrLf & _
                         "Cod. Impresa: " & dataReader("codimpresa").ToString.PadLeft(6, "0") & vbCrLf & _
                         "Tipologia: " & dataReader("tipoimpresa.descrizione") & vbCrLf & _
@@ -652,7 +661,7 @@ Public Class creaordine
         'creazione paragrafo testo scheda di conservazione
 
         font2 = FontFactory.GetFont("ARIAL", 9)
-        paragrafo = New Paragraph("Il pacco da Lei ricevuto, spedito all'impresa, contiene l'abbigliamento e le scarpe antinfortunistiche scelte dall'Ente Esempio per la fornitura estiva." & vbCrLf & _
+        paragrafo = New Paragraph("Il pacco da Lei ricevuto, spedito all'impresa, contiene l'abbigliamento e le scarpe antinfortunistiche scelte dall'Ente Esempio per la fornitura " & header_stagione & "." & vbCrLf & _
         "A fondo pagina troverà l'elenco dei capi con la taglia da Lei assegnata e a fianco una casella dove segnare la nuova taglia o il nuovo numero di scarpa qualora uno o più capi non fossero della misura giusta." & vbCrLf & _
         "Il cambio dei capi di abbigliamento e/o/ delle scarpe per le taglie non corrispondenti verrà effettuato unicamente e gratuitamente presso i magazzini della ditta", font2)
         paragrafo.SpacingAfter = 5

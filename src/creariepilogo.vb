@@ -45,6 +45,7 @@ Public Class creariepilogo
             ' If no order row matches, the heading line stays empty.
             intestazioneordine = "Ordine n. " & dbReader("ordn") & " - Stagione " & stagione & " - Anno " & dbReader("anno") & " - Data generazione " & dbReader("dataora")
         End If
+        dbReader.Close()
         ' ---------------------------------------------------------------------------------
 
         Dim colonne As Integer

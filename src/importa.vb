@@ -52,6 +52,7 @@ Public Class importa
         ' A non-empty readState is the error text from GetFileContents. It is shown to the user
         ' and the import stops before touching that table.
         If readState <> "" Then
+            conn.Close()
             stopImport(readState)
             Exit Sub
         End If
@@ -187,6 +188,7 @@ Public Class importa
         fileC = ""
         fileC = GetFileContents(files_path & "\CEDIP00F.txt", readState)
         If readState <> "" Then
+            conn.Close()
             stopImport(readState)
             Exit Sub
         End If
@@ -267,6 +269,7 @@ Public Class importa
                 empty = True
             End If
         End If
+        icmd.Close()
 
         ' flag changed workers as updated
         sql = "UPDATE lavoratori, lavoratori_tmp SET lavoratori.updated = True WHERE lavoratori.codlavoratore = lavoratori_tmp.codlavoratore " & _
@@ -351,6 +354,7 @@ Public Class importa
         fileC = ""
         fileC = GetFileContents(files_path & "\CEDI100F.txt", readState)
         If readState <> "" Then
+            conn.Close()
             stopImport(readState)
             Exit Sub
         End If

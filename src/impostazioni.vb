@@ -24,10 +24,9 @@ Public Class impostazioni
             files_path = txt_path.Text
             impostazioni_chiudi()
         Else
+            ' The window stays open, so the path can be corrected and saved again.
             MsgBox("Errore durante il salvataggio: " + errm)
         End If
-
-        impostazioni_chiudi()
 
     End Sub
 

@@ -111,6 +111,7 @@ Public Class imprese_edit
                 cn.Close()
                 MsgBox("Il codice inserito è già utilizzato!", vbExclamation, "Attenzione")
             Else
+                dr.Close()
 
                 ' second query
                 query = "SELECT * FROM imprese WHERE codimpresa <> " & currentImp & " AND (piva <> '' AND (piva = ? OR piva = ?) OR codfisc <> '' AND (codfisc = ? OR codfisc = ?))"
@@ -131,6 +132,7 @@ Public Class imprese_edit
                         Exit Sub
                     End If
                 End If
+                dr.Close()
 
                 'final query
                 query = "UPDATE imprese SET codimpresa = " & newimp_cod.Text & "," &
@@ -160,6 +162,7 @@ Public Class imprese_edit
                 ' Exactly one row must change. Otherwise an error is shown and the dialog stays
                 ' open.
                 If dr.RecordsAffected <> 1 Then
+                    cn.Close()
                     MsgBox("Errore durante il salvataggio")
                 Else
                     cn.Close()

@@ -28,8 +28,8 @@ Public Class imprese_lavoratori
         Dim dbDataAdapter As OleDbDataAdapter
 
         ' The aliases mansione and posizione must match the grid columns' DataPropertyName; the
-        ' inner RIGHT JOIN keeps workers who have no role.
-        Dim dbCommandString As String = "SELECT codlavoratore, anagrafica,dataassunz, mansioni.descrizione AS mansione, posizioni.descrizione AS posizione FROM posizioni LEFT JOIN (mansioni RIGHT JOIN lavoratori ON mansioni.idmansione = lavoratori.idmansione) ON posizioni.idposizione = lavoratori.idposizione WHERE codimpresa = " & currentImp & " ORDER BY anagrafica ASC"
+        ' RIGHT JOINs keep workers who have no role or no position.
+        Dim dbCommandString As String = "SELECT codlavoratore, anagrafica,dataassunz, mansioni.descrizione AS mansione, posizioni.descrizione AS posizione FROM posizioni RIGHT JOIN (mansioni RIGHT JOIN lavoratori ON mansioni.idmansione = lavoratori.idmansione) ON posizioni.idposizione = lavoratori.idposizione WHERE codimpresa = " & currentImp & " ORDER BY anagrafica ASC"
         dbConnection.Open()
         dbDataAdapter = New OleDbDataAdapter(dbCommandString, dbConnection)
 
@@ -49,6 +49,7 @@ Public Class imprese_lavoratori
     End Sub
 
     Private Sub impreseEdit_Click(sender As Object, e As EventArgs) Handles impreseEdit.Click
+        If lavoratoriList.RowCount = 0 Then Exit Sub
         'se riga selezionata
         If IsNumeric(lavoratoriList.SelectedCells(0).Value) Then
         End If

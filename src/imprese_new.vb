@@ -36,6 +36,7 @@ Public Class imprese_new
                 MsgBox("Il codice inserito è già utilizzato!", vbExclamation + vbOKOnly, "Attenzione")
                 Exit Sub
             End If
+            rd.Close()
 
             'Check Partita IVA, Codice Fiscale esistente
             esegui = "SELECT * FROM imprese WHERE piva <> '' AND (piva = ? OR piva = ?) OR codfisc <> '' AND (codfisc = ? OR codfisc = ?)" 'query della ricerca delle imprese
@@ -60,6 +61,7 @@ Public Class imprese_new
                     Exit Sub
                 End If
             End If
+            rd.Close()
 
             'Inserisce nuova impresa
             esegui = "INSERT INTO imprese (codimpresa,anagrafica,indirizzo,cap,citta,prov,codfisc,piva,idtipoimp,idsospensione,updated) VALUES (?,?,?,?,?,?,?,?,?,?, True)"
@@ -78,6 +80,7 @@ Public Class imprese_new
             ' RecordsAffected must be exactly 1 to count the insert as done.
             rd = cmd.ExecuteReader 'ciclo
             If Not rd.RecordsAffected = 1 Then 'Verifica l'avvenuto inserimento
+                con.Close()
                 MsgBox("Errore durante l'inserimento", vbCritical + vbOKOnly, "Errore!")
                 Exit Sub
             Else

@@ -11,8 +11,9 @@ Public Class imprese_ordini
         conn.Open()
 
         ' RIGHT JOIN keeps every ordinigen row of the company, even with no matching order, so
-        ' anno, stagione and ordn can be empty.
-        Dim sqlstr As String = "SELECT " & _
+        ' anno, stagione and ordn can be empty. Each row takes its own article, once however many
+        ' trades share the code.
+        Dim sqlstr As String = "SELECT DISTINCT " & _
             "ordinigen.anagrafica, " & _
             "articoli.codarticolo, " & _
             "articoli.descrizione, " & _
@@ -25,7 +26,7 @@ Public Class imprese_ordini
         "RIGHT JOIN ordinigen " & _
         "ON ordini.idordine = ordinigen.idordine) " & _
         "LEFT JOIN articoli " & _
-        "ON ordini.idordine = articoli.idordine " & _
+        "ON ordini.idordine = articoli.idordine AND ordinigen.codarticolo = articoli.codarticolo " & _
         "WHERE " & _
             "ordinigen.codimpresa=" & nImpresa & " " & _
         "ORDER BY " & _
@@ -43,13 +44,14 @@ Public Class imprese_ordini
 
         Dim i As Integer
         ' Cells(5) is the Stagione column by its position in the designer, so adding or moving
-        ' columns there changes this index. Any code other than "E" is shown as "Inverno".
+        ' columns there changes this index. Any code other than "E" is shown as "Inverno"; a row
+        ' with no order keeps it empty.
         For i = 0 To impOrdiniList.Rows.Count - 1
             Dim stagione As String
-            stagione = impOrdiniList.Rows(i).Cells(5).Value
+            stagione = Convert.ToString(impOrdiniList.Rows(i).Cells(5).Value)
             If stagione = "E" Then
                 stagione = "Estate"
-            Else
+            ElseIf stagione <> "" Then
                 stagione = "Inverno"
             End If
             impOrdiniList.Rows(i).Cells(5).Value = stagione

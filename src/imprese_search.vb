@@ -21,11 +21,15 @@ Public Class imprese_search
         'cambia cursore per visualizzare che c'è un'elaborazione in atto
         Me.Cursor = Cursors.WaitCursor
         ' Asterisks are removed because they are the filter's wildcard. Single quotes are doubled
-        ' so the name stays inside the quoted pattern.
+        ' so the text stays inside the quoted pattern, and brackets and % are matched as such.
         Dim anag As String = impsearch_anag.Text.Replace("*", "")
         anag = anag.Replace("'", "''")
-        ' A row must contain the name and, in either piva or codfisc, the tax code.
-        imprese.ImpreseBindingSource.Filter = String.Format("anagrafica LIKE '*" & anag & "*' AND (piva LIKE '*" & impsearch_piva.Text & "*' OR codfisc LIKE '*" & impsearch_piva.Text) & "*')"
+        anag = System.Text.RegularExpressions.Regex.Replace(anag, "[\[\]%]", "[$0]")
+        Dim piva As String = impsearch_piva.Text.Replace("*", "").Replace("'", "''")
+        piva = System.Text.RegularExpressions.Regex.Replace(piva, "[\[\]%]", "[$0]")
+        ' A row must contain the name and, in either piva or codfisc, the tax code; an empty piva
+        ' or codfisc counts as "".
+        imprese.ImpreseBindingSource.Filter = String.Format("anagrafica LIKE '*{0}*' AND (IsNull(piva, '') LIKE '*{1}*' OR IsNull(codfisc, '') LIKE '*{1}*')", anag, piva)
         'reimposta cursore
         Me.Cursor = Cursors.Default
     End Sub
@@ -33,8 +37,8 @@ Public Class imprese_search
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         'cambia cursore per visualizzare che c'è un'elaborazione in atto
         Me.Cursor = Cursors.WaitCursor
-        ' Resets the list with match-all patterns instead of an empty filter.
-        imprese.ImpreseBindingSource.Filter = String.Format("anagrafica LIKE '*' AND piva LIKE '*' AND codfisc LIKE '*'")
+        ' An empty filter shows every company, those with no piva or codfisc too.
+        imprese.ImpreseBindingSource.Filter = ""
         Me.Cursor = Cursors.Default
     End Sub
 

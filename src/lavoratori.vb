@@ -58,11 +58,13 @@ Public Class lavoratori
                 ' Sizes are removed only when exactly one worker row was deleted; otherwise the
                 ' error is shown and taglie is left untouched.
                 If dataReader.RecordsAffected = 1 Then
+                    dataReader.Close()
                     'taglie
                     daAnnullare = "DELETE FROM taglie WHERE codlavoratore = ?"
                     dataCommand = New OleDb.OleDbCommand(daAnnullare, dataConnection)
                     dataCommand.Parameters.AddWithValue("codlavoratore", Me.lavoratoriList.SelectedCells(0).Value)
                     dataReader = dataCommand.ExecuteReader
+                    dataReader.Close()
                     'fine taglie
                     Me.Cursor = Cursors.WaitCursor
                     ' The row is dropped from the grid instead of refilling from the database, so

@@ -192,6 +192,7 @@ Public Class lavoratori_edit
                 MsgBox("Il codice inserito è già utilizzato!", MsgBoxStyle.Exclamation, "Attenzione")
                 Exit Sub
             Else
+                dr2.Close()
                 ' A duplicate fiscal code is only a warning, and blank codes are never compared.
                 ' The name, column 3, of each match is listed.
                 query2 = "SELECT * FROM lavoratori WHERE codfisc <> '' AND codfisc = ? AND codlavoratore <> ?"
@@ -210,6 +211,7 @@ Public Class lavoratori_edit
                         Exit Sub
                     End If
                 End If
+                dr2.Close()
             End If
 
             Dim opimp As String = "O"
@@ -292,6 +294,7 @@ Public Class lavoratori_edit
                     Cmd2.Parameters.AddWithValue("?", Val(nscarpinv.SelectedItem))
                     dr2 = Cmd2.ExecuteReader
                     If dr2.RecordsAffected <> 1 Then
+                        cn2.Close()
                         MsgBox("Errore durante l'inserimento delle taglie", MsgBoxStyle.Critical, "Errore!")
                         ' By this point the lavoratori update is already saved, and the dialog
                         ' stays open.
@@ -299,6 +302,7 @@ Public Class lavoratori_edit
                     End If
                 End If
 
+                cn2.Close()
                 'aggiorna il datagrid e chiudi questa finestra
                 Me.Cursor = Cursors.WaitCursor
                 ' The grid is cleared before the refill so it shows the edited code and values.
@@ -307,6 +311,7 @@ Public Class lavoratori_edit
                 lavoratori.lavoratoriStatusLabel.Text = "Lavoratori presenti: " & lavoratori.LavoratoriBindingSource.Count
                 Dispose()
             Else
+                cn2.Close()
                 MsgBox("Errore durante il salvataggio", MsgBoxStyle.Critical, "Errore!")
             End If
         Else

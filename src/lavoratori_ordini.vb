@@ -20,7 +20,7 @@ Public Class lavoratori_ordini
         vCnOra.Open()
 
         ' Popola il datagrid con gli ordini associati al lavoratore selezionato
-        Dim query As String = "SELECT lavoratori.anagrafica AS lavanagr, articoli.codarticolo, articoli.descrizione, ordinilav.taglia, imprese.anagrafica AS impresa, ordini.anno, ordini.stagione, ordini.ordn FROM (((ordinilav LEFT JOIN imprese ON ordinilav.codimpresa = imprese.codimpresa) LEFT JOIN articoli ON ordinilav.idordine = articoli.idordine) LEFT JOIN ordini ON ordinilav.idordine = ordini.idordine) LEFT JOIN lavoratori ON ordinilav.codlavoratore = lavoratori.codlavoratore WHERE ordinilav.codlavoratore = " & idlav & " ORDER BY ordini.anno DESC, ordini.ordn DESC, articoli.descrizione"
+        Dim query As String = "SELECT lavoratori.anagrafica AS lavanagr, articoli.codarticolo, articoli.descrizione, ordinilav.taglia, imprese.anagrafica AS impresa, ordini.anno, ordini.stagione, ordini.ordn FROM (((ordinilav LEFT JOIN imprese ON ordinilav.codimpresa = imprese.codimpresa) LEFT JOIN articoli ON ordinilav.idarticolo = articoli.idarticolo) LEFT JOIN ordini ON ordinilav.idordine = ordini.idordine) LEFT JOIN lavoratori ON ordinilav.codlavoratore = lavoratori.codlavoratore WHERE ordinilav.codlavoratore = " & idlav & " ORDER BY ordini.anno DESC, ordini.ordn DESC, articoli.descrizione"
         Dim vDaDoc As OleDbDataAdapter
         vDaDoc = New OleDbDataAdapter(query, vCnOra)
         
@@ -34,11 +34,12 @@ Public Class lavoratori_ordini
         ' Formatta la stagione
         For y As Integer = 0 To impOrdiniList.Rows.Count - 1
             ' Cells(6) is the Stagione column, counting the hidden lavanagr column at index 0.
-            ' Only "E" becomes "Estate"; every other value is shown as "Inverno".
-            Dim tmpstagione As String = impOrdiniList.Rows(y).Cells(6).Value
+            ' Only "E" becomes "Estate"; every other value is shown as "Inverno", and a row with
+            ' no order keeps it empty.
+            Dim tmpstagione As String = Convert.ToString(impOrdiniList.Rows(y).Cells(6).Value)
             If tmpstagione = "E" Then
                 tmpstagione = "Estate"
-            Else
+            ElseIf tmpstagione <> "" Then
                 tmpstagione = "Inverno"
             End If
             impOrdiniList.Rows(y).Cells(6).Value = tmpstagione

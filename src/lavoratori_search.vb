@@ -23,11 +23,13 @@ Public Class lavoratori_search
         Me.Cursor = Cursors.WaitCursor
         Dim anagstr As String = impsearch_anag.Text.Replace("*", "")
         anagstr = anagstr.Replace("'", "''")
+        anagstr = System.Text.RegularExpressions.Regex.Replace(anagstr, "[\[\]%]", "[$0]")
         Dim pivastr As String = impsearch_piva.Text.Replace("*", "").Replace("'", "''")
+        pivastr = System.Text.RegularExpressions.Regex.Replace(pivastr, "[\[\]%]", "[$0]")
         ' This filters the lavoratori form's binding source. "*" is removed because it is the
-        ' wildcard in this filter syntax, and quotes are doubled so an apostrophe stays inside the
-        ' literal.
-        lavoratori.LavoratoriBindingSource.Filter = String.Format("anagrafica LIKE '*" & anagstr & "*' AND codfisc LIKE '*" & pivastr & "*'")
+        ' wildcard in this filter syntax, quotes are doubled so an apostrophe stays inside the
+        ' literal, and brackets and % are matched as such.
+        lavoratori.LavoratoriBindingSource.Filter = String.Format("anagrafica LIKE '*{0}*' AND codfisc LIKE '*{1}*'", anagstr, pivastr)
         Me.Cursor = Cursors.Default
 
     End Sub

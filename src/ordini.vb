@@ -164,16 +164,21 @@ Public Class ordini
                         sql = "DELETE FROM articoli WHERE idordine = " & dr("idordine")
                         Cmd = New OleDbCommand(sql, cn)
                         drDelete = Cmd.ExecuteReader
+                        drDelete.Close()
                         sql = "DELETE FROM ordini WHERE idordine = " & dr("idordine")
                         Cmd = New OleDbCommand(sql, cn)
                         drDelete = Cmd.ExecuteReader
+                        drDelete.Close()
                         sql = "DELETE FROM ordinigen WHERE idordine = " & dr("idordine")
                         Cmd = New OleDbCommand(sql, cn)
                         drDelete = Cmd.ExecuteReader
+                        drDelete.Close()
                         sql = "DELETE FROM ordinilav WHERE idordine = " & dr("idordine")
                         Cmd = New OleDbCommand(sql, cn)
                         drDelete = Cmd.ExecuteReader
+                        drDelete.Close()
                     End While
+                    dr.Close()
                 End If
                 cn.Close()
                 ' OrdersTree opens the shared cn itself, so cn must be closed before this call.
@@ -182,6 +187,7 @@ Public Class ordini
                 populateArticoli()
             Catch ex As Exception
                 cn.Close()
+                Me.Cursor = Cursors.Default
                 MsgBox("Impossibile eliminare l'elemento", MsgBoxStyle.Critical, "Errore!")
             End Try
             populateOrdini()
@@ -342,7 +348,7 @@ Public Class ordini
     Private Sub buttonTXT_Click(sender As System.Object, e As System.EventArgs) Handles buttonTXT.Click
         Dim openNoTEPad As New Process
         With openNoTEPad.StartInfo
-            .Arguments = "ordini/ord" & currentOrder.ToString.PadLeft(6, "0") & "_trac.txt"
+            .Arguments = """ordini/ord" & currentOrder.ToString.PadLeft(6, "0") & "_trac.txt"""
             .UseShellExecute = True
             .WindowStyle = ProcessWindowStyle.Normal
             .FileName = "notepad.exe"

@@ -35,6 +35,11 @@ Public Class ordini_data
         ' The month number is the list index plus one because months were added in calendar order.
         ' For example, day "05" with "Marzo" and 2025 gives "05/03/2025".
         ordini.dataConsegna = data_gg.SelectedItem & "/" & mese.ToString.PadLeft(2, "0") & "/" & data_aaaa.SelectedItem
+        ' A day that the month lacks, such as 31/04, is refused and the dialog stays open.
+        If Not checkDate(ordini.dataConsegna) Then
+            MsgBox("Data di consegna errata", MsgBoxStyle.Exclamation, "Attenzione!")
+            Exit Sub
+        End If
         Me.Hide()
         ' This dialog is hidden first so only the import window shows, and it is disposed only
         ' after that window closes.

@@ -54,15 +54,18 @@ Public Class ordini_edit
         ImpostaParametri(dbCommand, currYear, currSeason)
         dbReader = dbCommand.ExecuteReader()
         If dbReader.Read Then
+            dbConnection.Close()
             MsgBox("Esiste già l'ordine n° " & neword_n.Text & " stagione " & neword_stag.SelectedItem.ToString & " dell'anno " & neword_anno.SelectedItem.ToString)
             Exit Sub
         Else
+            dbReader.Close()
             ' If the order already has exactly these values, no update is run.
             querystring = "SELECT * FROM ordini WHERE anno = ? AND stagione = ? AND ordn = ? AND idordine = ?"
             dbCommand = New OleDbCommand(querystring, dbConnection)
             ImpostaParametri(dbCommand, currYear, currSeason)
             dbReader = dbCommand.ExecuteReader()
             If dbReader.Read = False Then
+                dbReader.Close()
                 querystring = "UPDATE ordini SET anno = ?,stagione = ?, ordn = ? WHERE idordine = ?"
                 dbCommand = New OleDbCommand(querystring, dbConnection)
                 ImpostaParametri(dbCommand, currYear, currSeason)

@@ -147,6 +147,7 @@ Namespace Global.System.Data.OleDb
         Private ReadOnly names As New List(Of String)
         Private ReadOnly rows As New List(Of Object())
         Private position As Integer = -1
+        Private closed As Boolean
         Public ReadOnly Property RecordsAffected As Integer = -1
 
         Friend Sub New(ByVal recordsAffected As Integer)
@@ -211,18 +212,29 @@ Namespace Global.System.Data.OleDb
         End Property
 
         Public Function Read() As Boolean
+            If closed Then Throw New InvalidOperationException("Il lettore è chiuso.")
             position += 1
             Return position < rows.Count
         End Function
 
+        ''' <summary>
+        ''' The rows were read at once, so closing holds nothing back; as with Jet, the reader
+        ''' reads no more, and RecordsAffected still answers.
+        ''' </summary>
+        Public Sub Close()
+            closed = True
+        End Sub
+
         Default Public ReadOnly Property Item(ByVal ordinal As Integer) As Object
             Get
+                If closed Then Throw New InvalidOperationException("Il lettore è chiuso.")
                 Return rows(position)(ordinal)
             End Get
         End Property
 
         Default Public ReadOnly Property Item(ByVal name As String) As Object
             Get
+                If closed Then Throw New InvalidOperationException("Il lettore è chiuso.")
                 Dim ordinal As Integer = names.FindIndex(Function(n) n.Equals(name, StringComparison.OrdinalIgnoreCase))
                 If ordinal < 0 Then Throw New IndexOutOfRangeException(name)
                 Return rows(position)(ordinal)

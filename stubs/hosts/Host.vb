@@ -10,6 +10,22 @@ Module Host
         Dim trovato As Boolean = IO.File.Exists(percorso) OrElse IO.Directory.Exists(percorso)
         Dim riga As String = args(0) & " (sostituto): apertura di " & percorso & If(trovato, "", " (non trovato)")
         Console.WriteLine(riga)
-        IO.File.AppendAllText("aperture.log", riga & Environment.NewLine)
+        ' The program starts the stand-ins without waiting for them, so several may write at once:
+        ' each takes the log's lock in turn, so that no line is lost.
+        Using log As New IO.FileStream("aperture.log", IO.FileMode.OpenOrCreate, IO.FileAccess.Write, IO.FileShare.ReadWrite)
+            Do
+                Try
+                    log.Lock(0, 1)
+                    Exit Do
+                Catch ex As IO.IOException
+                    Threading.Thread.Sleep(50)
+                End Try
+            Loop
+            log.Seek(0, IO.SeekOrigin.End)
+            Dim testo() As Byte = Text.Encoding.UTF8.GetBytes(riga & Environment.NewLine)
+            log.Write(testo, 0, testo.Length)
+            log.Flush()
+            log.Unlock(0, 1)
+        End Using
     End Sub
 End Module

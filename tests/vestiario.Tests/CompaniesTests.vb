@@ -103,6 +103,10 @@ Public Class CompaniesTests
                 imprese.impreseEdit.PerformClick()
                 Assert.Equal({101}, Ui.Valori("SELECT codimpresa FROM imprese"))
                 Assert.Equal({"ALFA SRL"}, Ui.Celle(imprese.impreseList, 1))
+
+                ' Its exit button brings back the main window.
+                imprese.Button2.PerformClick()
+                Assert.True(vestiario.My.MyProject.Forms.home.Visible)
             End Sub)
     End Sub
 
@@ -113,18 +117,28 @@ Public Class CompaniesTests
                 Aggiungi(101, "ALFA SRL", "12345678901")
                 Aggiungi(102, "BETA SPA", "98765432101")
                 Aggiungi(103, "ALFABETA SNC", "55555555555")
-                Dim imprese = ApriImprese(3)
+                ' A company with neither VAT number nor fiscal code.
+                Ui.Sql("INSERT INTO imprese (codimpresa, anagrafica) VALUES (104, 'ALFA NORD SRL')")
+                Dim imprese = ApriImprese(4)
                 imprese.impreseSearch.PerformClick()
                 Dim ricerca = vestiario.My.MyProject.Forms.imprese_search
                 ricerca.impsearch_anag.Text = "alfa"
                 ricerca.btn_searchimp.PerformClick()
-                Assert.Equal(2, imprese.impreseList.RowCount)
+                Assert.Equal(3, imprese.impreseList.RowCount)
                 ricerca.impsearch_piva.Text = "555"
                 ricerca.btn_searchimp.PerformClick()
                 Assert.Equal("ALFABETA SNC", imprese.impreseList.Rows(0).Cells(1).Value)
                 Assert.Equal(1, imprese.impreseList.RowCount)
+                ' A quote or a brace is searched as typed.
+                ricerca.impsearch_piva.Text = "555'"
+                ricerca.btn_searchimp.PerformClick()
+                Assert.Equal(0, imprese.impreseList.RowCount)
+                ricerca.impsearch_piva.Text = ""
+                ricerca.impsearch_anag.Text = "alfa {"
+                ricerca.btn_searchimp.PerformClick()
+                Assert.Equal(0, imprese.impreseList.RowCount)
                 ricerca.Button2.PerformClick()
-                Assert.Equal(3, imprese.impreseList.RowCount)
+                Assert.Equal(4, imprese.impreseList.RowCount)
             End Sub)
     End Sub
 
@@ -133,12 +147,15 @@ Public Class CompaniesTests
         Ui.Run(
             Sub()
                 Aggiungi(101, "ALFA SRL")
+                Aggiungi(102, "BETA SPA")
                 Ui.Sql("INSERT INTO mansioni VALUES ('01', 'Manovale')")
-                Ui.Sql("INSERT INTO lavoratori (codlavoratore, codimpresa, anagrafica, dataassunz, idposizione, idmansione) VALUES (1000, 101, 'ROSSI MARIO', '01/03/2010', '00', '01'), (1001, 102, 'BIANCHI LUCA', '', '00', '01')")
+                ' VERDI has a position that the table lacks.
+                Ui.Sql("INSERT INTO lavoratori (codlavoratore, codimpresa, anagrafica, dataassunz, idposizione, idmansione) VALUES (1000, 101, 'ROSSI MARIO', '01/03/2010', '00', '01'), (1001, 103, 'BIANCHI LUCA', '', '00', '01'), (1002, 101, 'VERDI LUIGI', '', '05', '01')")
                 Ui.Sql("INSERT INTO ordini (idordine, anno, stagione, ordn) VALUES (1, 2026, 'E', 1)")
-                Ui.Sql("INSERT INTO articoli (idordine, idlavoro, idcapoabb, descrizione, codarticolo) VALUES (1, '01', 1, 'GIACCA ESTIVA', 'GE01')")
-                Ui.Sql("INSERT INTO ordinigen (codimpresa, anagrafica, idordine, tipo, t5, totale, codarticolo) VALUES (101, 'ALFA SRL', 1, 'VES', 3, 3, 'GE01')")
-                Dim imprese = ApriImprese(1)
+                Ui.Sql("INSERT INTO articoli (idordine, idlavoro, idcapoabb, descrizione, codarticolo) VALUES (1, '01', 1, 'GIACCA ESTIVA', 'GE01'), (1, '02', 1, 'GIACCA ESTIVA', 'GE01'), (1, '01', 4, 'SCARPA ESTIVA', 'SC01')")
+                ' The last row's order is gone.
+                Ui.Sql("INSERT INTO ordinigen (codimpresa, anagrafica, idordine, tipo, t5, totale, codarticolo) VALUES (101, 'ALFA SRL', 1, 'VES', 3, 3, 'GE01'), (101, 'ALFA SRL', 1, 'CAL', 2, 2, 'SC01'), (101, 'ALFA SRL', 9, 'VES', 4, 4, 'GE09')")
+                Dim imprese = ApriImprese(2)
                 Dim pagine As Integer = 0
                 Ui.OnDialog =
                     Sub(form)
@@ -151,11 +168,12 @@ Public Class CompaniesTests
                             Dim lavoratori = CType(form, vestiario.imprese_lavoratori)
                             Assert.Equal("Lavoratori di ALFA SRL", lavoratori.Text)
                             Assert.Equal({"ROSSI MARIO", "01/03/2010", "In forza", "Manovale"}, Enumerable.Range(1, 4).Select(Function(i) lavoratori.lavoratoriList.Rows(0).Cells(i).Value))
-                            Assert.Equal(1, lavoratori.lavoratoriList.RowCount)
+                            Assert.Equal({"ROSSI MARIO", "VERDI LUIGI"}, Ui.Celle(lavoratori.lavoratoriList, 1))
                             lavoratori.Button2.PerformClick()
                         ElseIf TypeOf form Is vestiario.imprese_ordini Then
                             Dim ordini = CType(form, vestiario.imprese_ordini)
-                            Assert.Equal({"ALFA SRL", "GE01", "GIACCA ESTIVA", "3", "2026", "Estate", "1"}, ordini.impOrdiniList.Rows(0).Cells.Cast(Of DataGridViewCell).Select(Function(c) Convert.ToString(c.Value)))
+                            Assert.Equal({"ALFA SRL GE01 GIACCA ESTIVA 3 2026 Estate 1", "ALFA SRL SC01 SCARPA ESTIVA 2 2026 Estate 1", "ALFA SRL   4   "},
+                                         ordini.impOrdiniList.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join(" ", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) Convert.ToString(c.Value)))))
                             ordini.Button1.PerformClick()
                             ordini.Button2.PerformClick()
                         ElseIf TypeOf form Is PrintPreviewDialog Then
@@ -164,6 +182,23 @@ Public Class CompaniesTests
                     End Sub
                 imprese.impreseEdit.PerformClick()
                 Assert.Equal(1, pagine)
+
+                ' A company with no workers: the edit button of its list does nothing.
+                Ui.Seleziona(imprese.impreseList, 1)
+                Ui.OnDialog =
+                    Sub(form)
+                        If TypeOf form Is vestiario.imprese_edit Then
+                            CType(form, vestiario.imprese_edit).Button4.PerformClick()
+                            CType(form, vestiario.imprese_edit).Button2.PerformClick()
+                        ElseIf TypeOf form Is vestiario.imprese_lavoratori Then
+                            Dim lavoratori = CType(form, vestiario.imprese_lavoratori)
+                            Assert.Equal(0, lavoratori.lavoratoriList.RowCount)
+                            lavoratori.impreseEdit.PerformClick()
+                            lavoratori.Button2.PerformClick()
+                        End If
+                    End Sub
+                imprese.impreseEdit.PerformClick()
+                Assert.Empty(Ui.Messages)
             End Sub)
     End Sub
 End Class

@@ -4,11 +4,18 @@ Public Class DatabaseTests
     Public Sub SettingsAreSavedAndReadAgainAtStart()
         Ui.Run(
             Sub()
+                ' A failed save says why and leaves the window open for another try.
+                Directory.CreateDirectory(Path.Combine(Ui.Folder, "settings.dat"))
                 Dim impostazioni = vestiario.My.MyProject.Forms.impostazioni
                 impostazioni.Show()
                 impostazioni.txt_path.Text = "/dati/as400"
                 impostazioni.btn_impsave.PerformClick()
+                Assert.Matches("^Errore durante il salvataggio: .", Assert.Single(Ui.Messages))
+                Assert.True(impostazioni.Visible)
+                Directory.Delete(Path.Combine(Ui.Folder, "settings.dat"))
+                impostazioni.btn_impsave.PerformClick()
                 Assert.Equal("/dati/as400", File.ReadAllText(Path.Combine(Ui.Folder, "settings.dat")))
+                Assert.True(impostazioni.IsDisposed)
 
                 vestiario.files_path = ""
                 vestiario.My.MyProject.Forms.home.Show()

@@ -61,12 +61,18 @@ Public Class OrdersTests
         vestiario.files_path = cartella
     End Sub
 
-    ''' <summary>Genera ordine, with the delivery date 15 March.</summary>
-    Private Shared Sub Genera(ByVal ordini As vestiario.ordini)
+    ''' <summary>Genera ordine, with the delivery date 15 March; a day of April given first must be refused.</summary>
+    Private Shared Sub Genera(ByVal ordini As vestiario.ordini, Optional ByVal giornoAprile As String = Nothing)
         Ui.OnDialog =
             Sub(form)
                 If TypeOf form Is vestiario.ordini_data Then
                     Dim data = CType(form, vestiario.ordini_data)
+                    If giornoAprile IsNot Nothing Then
+                        data.data_gg.SelectedItem = giornoAprile
+                        data.data_mm.SelectedItem = "Aprile"
+                        data.Button1.PerformClick()
+                        Assert.Equal({"Data di consegna errata"}, Ui.Messages)
+                    End If
                     data.data_gg.SelectedItem = "15"
                     data.data_mm.SelectedItem = "Marzo"
                     data.Button1.PerformClick()
@@ -164,6 +170,10 @@ Public Class OrdersTests
                         nuovo.check_stradale.Checked = True
                         nuovo.check_omaggio.Checked = True
                         Assert.False(nuovo.check_stradale.Checked Or nuovo.idcapoabb.Enabled)
+                        ' Unticked, the gift gives the trades back; ticked again, it takes them.
+                        nuovo.check_omaggio.Checked = False
+                        Assert.True(nuovo.check_stradale.Enabled And nuovo.check_asfaltista.Enabled And nuovo.idcapoabb.Enabled)
+                        nuovo.check_omaggio.Checked = True
                         nuovo.codarticolo.Text = "OM01"
                         nuovo.descrizione.Text = "CAPPELLINO"
                         nuovo.lavoratoriAdd.PerformClick()
@@ -229,7 +239,8 @@ Public Class OrdersTests
                 Dim ordini = ApriOrdini()
                 Clicca(ordini, anno.ToString, "E", id.ToString)
                 Ui.Seleziona(ordini.articoliList, 2)
-                Genera(ordini)
+                ' A delivery day that the month lacks is refused, and the dialog waits for another.
+                Genera(ordini, "31")
                 Assert.Equal("Ordine generato con sucesso", Ui.Messages.Last())
                 ' One article stays selected, and the company totals are its own.
                 Dim scelto As DataGridViewRow = Assert.Single(ordini.articoliList.SelectedRows.Cast(Of DataGridViewRow))

@@ -178,8 +178,9 @@ Public Class WorkersTests
                 Ui.Sql("INSERT INTO imprese (codimpresa, anagrafica) VALUES (101, 'ALFA SRL')")
                 Aggiungi(1000, "ROSSI MARIO", "")
                 Ui.Sql("INSERT INTO ordini (idordine, anno, stagione, ordn) VALUES (1, 2026, 'I', 2)")
-                Ui.Sql("INSERT INTO articoli (idarticolo, idordine, idlavoro, idcapoabb, descrizione, codarticolo) VALUES (7, 1, '02', 1, 'GIACCA INVERNALE', 'GI01')")
-                Ui.Sql("INSERT INTO ordinilav (idordine, idarticolo, codlavoratore, codimpresa, taglia, tipo) VALUES (1, 7, 1000, 101, 46, 'VES')")
+                Ui.Sql("INSERT INTO articoli (idarticolo, idordine, idlavoro, idcapoabb, descrizione, codarticolo) VALUES (7, 1, '02', 1, 'GIACCA INVERNALE', 'GI01'), (8, 1, '02', 4, 'SCARPA INVERNALE', 'SC01')")
+                ' The last row's order is gone.
+                Ui.Sql("INSERT INTO ordinilav (idordine, idarticolo, codlavoratore, codimpresa, taglia, tipo) VALUES (1, 7, 1000, 101, 46, 'VES'), (1, 8, 1000, 101, 41, 'CAL'), (9, 0, 1000, 101, 48, 'VES')")
                 Dim lavoratori = ApriLavoratori(1)
                 Dim pagine As Integer = 0
                 Ui.OnDialog =
@@ -190,7 +191,8 @@ Public Class WorkersTests
                         ElseIf TypeOf form Is vestiario.lavoratori_ordini Then
                             Dim ordini = CType(form, vestiario.lavoratori_ordini)
                             Assert.EndsWith(" ROSSI MARIO", ordini.Text)
-                            Assert.Equal({"ROSSI MARIO", "GI01", "GIACCA INVERNALE", "46", "ALFA SRL", "2026", "Inverno", "2"}, ordini.impOrdiniList.Rows(0).Cells.Cast(Of DataGridViewCell).Select(Function(c) Convert.ToString(c.Value)))
+                            Assert.Equal({"ROSSI MARIO GI01 GIACCA INVERNALE 46 ALFA SRL 2026 Inverno 2", "ROSSI MARIO SC01 SCARPA INVERNALE 41 ALFA SRL 2026 Inverno 2", "ROSSI MARIO   48 ALFA SRL   "},
+                                         ordini.impOrdiniList.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join(" ", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) Convert.ToString(c.Value)))))
                             ordini.Button1.PerformClick()
                             ordini.Button2.PerformClick()
                         ElseIf TypeOf form Is PrintPreviewDialog Then
