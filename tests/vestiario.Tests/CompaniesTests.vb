@@ -173,7 +173,7 @@ Public Class CompaniesTests
                         ElseIf TypeOf form Is vestiario.imprese_ordini Then
                             Dim ordini = CType(form, vestiario.imprese_ordini)
                             Assert.Equal({"ALFA SRL GE01 GIACCA ESTIVA 3 2026 Estate 1", "ALFA SRL SC01 SCARPA ESTIVA 2 2026 Estate 1", "ALFA SRL   4   "},
-                                         ordini.impOrdiniList.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join(" ", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) Convert.ToString(c.Value)))))
+                                         Ui.Righe(ordini.impOrdiniList))
                             ordini.Button1.PerformClick()
                             ordini.Button2.PerformClick()
                         ElseIf TypeOf form Is PrintPreviewDialog Then

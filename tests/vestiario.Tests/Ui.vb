@@ -226,6 +226,11 @@ Public Module Ui
         Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(colonna).Value)
     End Function
 
+    ''' <summary>Each row of a list as the text of its cells, blank-separated.</summary>
+    Public Function Righe(ByVal grid As DataGridView) As IEnumerable(Of String)
+        Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join(" ", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) Convert.ToString(c.Value))))
+    End Function
+
     Public Function Sql(ByVal query As String) As DataTable
         Using cn As New SqliteConnection("Data Source=" & Path.Combine(Folder, "db.mdb"))
             cn.Open()

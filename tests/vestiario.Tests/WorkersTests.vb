@@ -192,7 +192,7 @@ Public Class WorkersTests
                             Dim ordini = CType(form, vestiario.lavoratori_ordini)
                             Assert.EndsWith(" ROSSI MARIO", ordini.Text)
                             Assert.Equal({"ROSSI MARIO GI01 GIACCA INVERNALE 46 ALFA SRL 2026 Inverno 2", "ROSSI MARIO SC01 SCARPA INVERNALE 41 ALFA SRL 2026 Inverno 2", "ROSSI MARIO   48 ALFA SRL   "},
-                                         ordini.impOrdiniList.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join(" ", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) Convert.ToString(c.Value)))))
+                                         Ui.Righe(ordini.impOrdiniList))
                             ordini.Button1.PerformClick()
                             ordini.Button2.PerformClick()
                         ElseIf TypeOf form Is PrintPreviewDialog Then
