@@ -106,10 +106,9 @@ Public Class imprese
     End Sub
 
     ''' <summary>
-    ''' Bound to CellDoubleClick despite the name, so a double-click opens the editor like the edit
-    ''' button.
+    ''' A double-click opens the editor like the edit button.
     ''' </summary>
-    Private Sub impreseList_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles impreseList.CellDoubleClick
+    Private Sub impreseList_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles impreseList.CellDoubleClick
         If IsNumeric(impreseList.SelectedCells(0).Value) Then
             Cursor = Cursors.WaitCursor
             imprese_edit.ShowDialog(Me)

@@ -82,7 +82,7 @@ Public Class imprese_edit
         End If
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles buttonSave.Click
+    Private Sub buttonSave_Click(sender As Object, e As EventArgs) Handles buttonSave.Click
         Dim msg As String = ""
         If (Not IsNumeric(newimp_cod.Text)) Then
             msg = "Codice deve essere un numero"
@@ -180,7 +180,7 @@ Public Class imprese_edit
 
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles buttonDel.Click
+    Private Sub buttonDel_Click(sender As Object, e As EventArgs) Handles buttonDel.Click
 
         If (MsgBox("Proseguire con l'eliminazione di questa anagrafica?", vbYesNo, "Attenzione!") = MsgBoxResult.Yes) Then
             query = "DELETE FROM imprese WHERE codimpresa = " & currentImp

@@ -55,7 +55,7 @@ Public Class imprese_lavoratori
         End If
     End Sub
 
-    Private Sub lavoratoriList_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles lavoratoriList.CellContentDoubleClick
+    Private Sub lavoratoriList_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles lavoratoriList.CellContentDoubleClick
         'se riga selezionata
         If IsNumeric(lavoratoriList.SelectedCells(0).Value) Then
         End If

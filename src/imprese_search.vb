@@ -12,7 +12,7 @@ Public Class imprese_search
         Call chiudi()
     End Sub
 
-    Private Sub imprese_search_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles impsearch_piva.KeyUp, impsearch_anag.KeyUp
+    Private Sub imprese_search_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles impsearch_piva.KeyUp, impsearch_anag.KeyUp
         ' Enter in either box runs the same search as the Cerca button.
         If e.KeyValue = Keys.Enter Then Call cercaImp()
     End Sub

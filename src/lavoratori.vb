@@ -106,9 +106,9 @@ Public Class lavoratori
     End Sub
 
     ''' <summary>
-    ''' Runs on double-click, not content click, with the same checks as the edit button.
+    ''' Runs on double-click, with the same checks as the edit button.
     ''' </summary>
-    Private Sub lavoratoriList_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles lavoratoriList.CellDoubleClick
+    Private Sub lavoratoriList_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles lavoratoriList.CellDoubleClick
         'modifica singolo lavoratore
         If Me.lavoratoriList.RowCount = 0 Then Exit Sub
         If IsNumeric(Me.lavoratoriList.SelectedCells(0).Value) = True Then

@@ -148,7 +148,7 @@ Public Class lavoratori_edit
         Dispose()
     End Sub
 
-    Private Sub lavoratoriAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonSave.Click
+    Private Sub buttonSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonSave.Click
         Dim outstr As String = ""
         ' Only the first failing rule is reported.
         If Not IsNumeric(newlav_cod.Text) Then
@@ -327,7 +327,7 @@ Public Class lavoratori_edit
         End If
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonDel.Click
+    Private Sub buttonDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonDel.Click
         Dim confirm As MsgBoxResult = MsgBox("Proseguire con l'eliminazione di questa anagrafica?", MsgBoxStyle.YesNo, "Attenzione!")
         If confirm = MsgBoxResult.Yes Then
             ' Sizes are deleted only after exactly one worker row has been removed.

@@ -12,7 +12,7 @@ Public Class lavoratori_search
         chiudi()
     End Sub
 
-    Private Sub imprese_search_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles impsearch_anag.KeyUp, impsearch_piva.KeyUp
+    Private Sub lavoratori_search_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles impsearch_anag.KeyUp, impsearch_piva.KeyUp
         ' 13 is Enter, so pressing Enter in either box runs the search.
         If e.KeyValue = 13 Then
             cercaLav()
@@ -44,7 +44,7 @@ Public Class lavoratori_search
     ''' <summary>
     ''' Closing from the title bar also disposes the form, the same as Chiudi.
     ''' </summary>
-    Private Sub LavoratoriTableClosed() Handles MyBase.FormClosed
+    Private Sub lavoratori_search_FormClosed() Handles MyBase.FormClosed
         chiudi()
     End Sub
 End Class

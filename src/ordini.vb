@@ -247,7 +247,7 @@ Public Class ordini
 #End Region
 
 
-    Private Sub ordiniTree_Click(sender As System.Object, e As System.Windows.Forms.TreeNodeMouseClickEventArgs) Handles ordiniTree.NodeMouseClick
+    Private Sub ordiniTree_NodeMouseClick(sender As System.Object, e As System.Windows.Forms.TreeNodeMouseClickEventArgs) Handles ordiniTree.NodeMouseClick
         Dim CurrentNode As New TreeNode
         CurrentNode = e.Node
         ' Clicking a year or season node sets currentOrder to 0, which empties the article grid.
@@ -273,7 +273,7 @@ Public Class ordini
         End If
     End Sub
 
-    Private Sub articoliList_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles articoliList.CellClick
+    Private Sub articoliList_CellClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles articoliList.CellClick
         ' Under Mono a click does not focus the grid, and populateOrdini would go back to row 0.
         articoliList.Focus()
         populateOrdini()
@@ -427,7 +427,7 @@ Public Class ordini
         creariepilogo.ShowDialog(Me)
     End Sub
 
-    Private Sub riepButton_Click(sender As System.Object, e As System.EventArgs) Handles riepEsclButton.Click
+    Private Sub riepEsclButton_Click(sender As System.Object, e As System.EventArgs) Handles riepEsclButton.Click
         Me.Cursor = Cursors.WaitCursor
         ordini_lavescl.ShowDialog(Me)
     End Sub

@@ -1,7 +1,7 @@
 Imports System.Data.OleDb
 Public Class ordini_edit
 
-    Private Sub ordini_new_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ordini_edit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim newstag As String
         Dim cont_anno As Integer

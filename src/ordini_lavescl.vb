@@ -2,10 +2,7 @@ Imports System.Data.OleDb
 
 Public Class ordini_lavescl
 
-    ''' <summary>
-    ''' The Handles clause binds this to Load; the method name plays no part.
-    ''' </summary>
-    Private Sub ordini_implist_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ordini_lavescl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim dbconn As New OleDbConnection(My.Settings.dbConnectionString)
         dbconn.Open()
 
