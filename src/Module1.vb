@@ -18,13 +18,12 @@ Module Module1
                           ByVal FullPath As String, _
                           Optional ByVal append As Boolean = False, _
                           Optional ByRef ErrInfo As String = "") As Boolean
-        Dim bAns As Boolean = False
-        Dim objReader As System.IO.StreamWriter
+        Dim objWriter As System.IO.StreamWriter
 
         Try
-            objReader = New System.IO.StreamWriter(FullPath, append)
-            objReader.Write(strData)
-            objReader.Close()
+            objWriter = New System.IO.StreamWriter(FullPath, append)
+            objWriter.Write(strData)
+            objWriter.Close()
             Return True
         Catch Ex As Exception
             ErrInfo = Ex.Message

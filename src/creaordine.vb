@@ -39,9 +39,9 @@ Public Class creaordine
 
     Private Sub ord2db()
         Dim rigaWriter As String
-        Dim codimpresa, anno, numeroOrdine, ordn, codsegnalazione, tgiaccaest, tgiaccainv, tpantest, tpantinv, tgiubest, tgiubinv, nscarpest, nscarpinv, lavoratoreImpresa, codlavoratore As Integer
+        Dim codimpresa, anno, numeroOrdine, ordn, idarticolo, tgiaccaest, tgiaccainv, tpantest, tpantinv, tgiubest, tgiubinv, nscarpest, nscarpinv, lavoratoreImpresa, codlavoratore As Integer
         Dim anagrafica, anag, indirizzo, citta, cap, prov, stagione, piva, casa, cell, email, tipoimpresa, riferimento, mail_rif, cell_rif, data, codarticolo As String
-        Dim dataora, data_nasc, data_ass, tipo, taglia, lavoratoreCodarticolo, campo As String
+        Dim dataora, data_nasc, data_ass, tipo, taglia, descrizioneCapo, campo As String
         Dim listaLavoratori() As String
         Dim i, varCount, varNum, totale, curCantiere, curImpresa, prevImpresa As Integer
         Dim sommatot As Decimal = 0
@@ -135,15 +135,15 @@ Public Class creaordine
             While dataReader1.Read
 
                 codarticolo = dataReader1("codarticolo")
-                codsegnalazione = dataReader1("idarticolo")
+                idarticolo = dataReader1("idarticolo")
                 tipo = dataReader1("tipo")
-                lavoratoreCodarticolo = dataReader1("capoabbigliamento.descrizione")
-                misura = calcoloTaglia(stagione, lavoratoreCodarticolo, dataReader1("tgiaccaest"), dataReader1("tgiaccainv"), dataReader1("tpantest"), dataReader1("tpantinv"), dataReader1("tgiubest"), dataReader1("tgiubinv"), dataReader1("nscarpest"), dataReader1("nscarpinv"))
+                descrizioneCapo = dataReader1("capoabbigliamento.descrizione")
+                misura = calcoloTaglia(stagione, descrizioneCapo, dataReader1("tgiaccaest"), dataReader1("tgiaccainv"), dataReader1("tpantest"), dataReader1("tpantinv"), dataReader1("tgiubest"), dataReader1("tgiubinv"), dataReader1("nscarpest"), dataReader1("nscarpinv"))
                 codimpresa = dataReader1("lavoratori.codimpresa")
                 codlavoratore = dataReader1("lavoratori.codlavoratore")
                 If misura > 0 Then
                     varNum = varNum + 1
-                    sql = "INSERT INTO ordinilav (idordine,idarticolo,codlavoratore,codimpresa,taglia, tipo) VALUES (" & numeroOrdine & "," & codsegnalazione & "," & codlavoratore & "," & codimpresa & ",'" & misura & "',?)"
+                    sql = "INSERT INTO ordinilav (idordine,idarticolo,codlavoratore,codimpresa,taglia, tipo) VALUES (" & numeroOrdine & "," & idarticolo & "," & codlavoratore & "," & codimpresa & ",'" & misura & "',?)"
                     command = New OleDbCommand(sql, con)
                     command.Parameters.AddWithValue("@tipo", tipo)
                     command.ExecuteNonQuery()

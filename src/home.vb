@@ -4,11 +4,9 @@ Public Class home
         'settings
         Dim settings_file As String = ".\settings.dat"
         Dim errorstring As String = ""
-        Dim my_settings_array As String
         ' The whole returned content is used as files_path as is, with no splitting or trimming,
         ' so the settings file must hold only the data folder path.
-        my_settings_array = GetFileContents(settings_file, errorstring)
-        files_path = my_settings_array
+        files_path = GetFileContents(settings_file, errorstring)
 
     End Sub
 

@@ -263,13 +263,13 @@ Public Class importa
         ' never empty, so the flag reset at the end would not happen.
         sql = "SELECT COUNT(*) AS totale FROM lavoratori"
         cmds = New OleDb.OleDbCommand(sql, conn)
-        Dim icmd As OleDb.OleDbDataReader = cmds.ExecuteReader()
-        If icmd.Read() Then
-            If icmd("totale") = 0 Then
+        Dim dr As OleDb.OleDbDataReader = cmds.ExecuteReader()
+        If dr.Read() Then
+            If dr("totale") = 0 Then
                 empty = True
             End If
         End If
-        icmd.Close()
+        dr.Close()
 
         ' flag changed workers as updated
         sql = "UPDATE lavoratori, lavoratori_tmp SET lavoratori.updated = True WHERE lavoratori.codlavoratore = lavoratori_tmp.codlavoratore " & _

@@ -14,13 +14,12 @@ Public Class impostazioni
 
     Private Sub impsave(sender As System.Object, e As System.EventArgs) Handles btn_impsave.Click
 
-        Dim onError As Boolean
+        Dim saved As Boolean
         Dim errm As String = ""
-        ' True means success here. The relative path resolves against the working directory, as in
-        ' Load.
-        onError = SaveTextToFile(txt_path.Text, ".\settings.dat", False, errm)
+        ' The relative path resolves against the working directory, as in Load.
+        saved = SaveTextToFile(txt_path.Text, ".\settings.dat", False, errm)
 
-        If onError Then
+        If saved Then
             files_path = txt_path.Text
             impostazioni_chiudi()
         Else

@@ -24,7 +24,7 @@ Public Class imprese_lavoratori
         'Popola datagridview lavoratori
         Dim dbConnection As New OleDbConnection(My.Settings.dbConnectionString)
 
-        Dim dbDataSet As DataTable
+        Dim lavTable As DataTable
         Dim dbDataAdapter As OleDbDataAdapter
 
         ' The aliases mansione and posizione must match the grid columns' DataPropertyName; the
@@ -33,9 +33,9 @@ Public Class imprese_lavoratori
         dbConnection.Open()
         dbDataAdapter = New OleDbDataAdapter(dbCommandString, dbConnection)
 
-        dbDataSet = New DataTable("lavTable")
-        dbDataAdapter.Fill(dbDataSet)
-        lavoratoriList.DataSource = dbDataSet
+        lavTable = New DataTable("lavTable")
+        dbDataAdapter.Fill(lavTable)
+        lavoratoriList.DataSource = lavTable
         dbConnection.Close()
 
     End Sub

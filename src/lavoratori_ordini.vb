@@ -11,25 +11,25 @@ Public Class lavoratori_ordini
 
     Private Sub lavoratori_ordini_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Dim vCnOra As OleDbConnection
-        vCnOra = New OleDbConnection(My.Settings.dbConnectionString)
+        Dim vCn As OleDbConnection
+        vCn = New OleDbConnection(My.Settings.dbConnectionString)
 
         Dim idlav As Integer = lavoratori_edit.currentLav
 
         ' apre la connessione al database
-        vCnOra.Open()
+        vCn.Open()
 
         ' Popola il datagrid con gli ordini associati al lavoratore selezionato
         Dim query As String = "SELECT lavoratori.anagrafica AS lavanagr, articoli.codarticolo, articoli.descrizione, ordinilav.taglia, imprese.anagrafica AS impresa, ordini.anno, ordini.stagione, ordini.ordn FROM (((ordinilav LEFT JOIN imprese ON ordinilav.codimpresa = imprese.codimpresa) LEFT JOIN articoli ON ordinilav.idarticolo = articoli.idarticolo) LEFT JOIN ordini ON ordinilav.idordine = ordini.idordine) LEFT JOIN lavoratori ON ordinilav.codlavoratore = lavoratori.codlavoratore WHERE ordinilav.codlavoratore = " & idlav & " ORDER BY ordini.anno DESC, ordini.ordn DESC, articoli.descrizione"
         Dim vDaDoc As OleDbDataAdapter
-        vDaDoc = New OleDbDataAdapter(query, vCnOra)
+        vDaDoc = New OleDbDataAdapter(query, vCn)
         
-        Dim vDataSet As System.Data.DataTable = New System.Data.DataTable("articoliTable")
-        vDaDoc.Fill(vDataSet)
+        Dim vTable As System.Data.DataTable = New System.Data.DataTable("articoliTable")
+        vDaDoc.Fill(vTable)
 
         ' Grid columns bind by DataPropertyName to the query's column names and aliases (lavanagr,
         ' impresa). Renaming one in the SQL leaves its column blank.
-        impOrdiniList.DataSource = vDataSet
+        impOrdiniList.DataSource = vTable
 
         ' Formatta la stagione
         For y As Integer = 0 To impOrdiniList.Rows.Count - 1
@@ -48,7 +48,7 @@ Public Class lavoratori_ordini
         ' The same query runs again only to read the worker name from its first row. With no
         ' orders, Read returns False and the title keeps no name.
         Dim vCmd2 As OleDbCommand
-        vCmd2 = New OleDbCommand(query, vCnOra)
+        vCmd2 = New OleDbCommand(query, vCn)
 
         Dim vDr As OleDbDataReader
         vDr = vCmd2.ExecuteReader()
@@ -57,7 +57,7 @@ Public Class lavoratori_ordini
             strheader = vDr.Item("lavanagr")
             Me.Text = Me.Text & " " & strheader
         End If
-        vCnOra.Close()
+        vCn.Close()
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
@@ -67,19 +67,19 @@ Public Class lavoratori_ordini
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         'Stampa del contenuto della tabella
 
-        Dim impressesave As New PrintDocument
-        impressesave.DocumentName = "Articoli consegnati"
+        Dim stampa As New PrintDocument
+        stampa.DocumentName = "Articoli consegnati"
         ' The handlers read tabellaDaStampare and printHeader. Both are set before ShowDialog,
         ' which is when the preview renders the pages.
-        AddHandler impressesave.BeginPrint, AddressOf print.preparaStampa
-        AddHandler impressesave.PrintPage, AddressOf print.inizioStampa
+        AddHandler stampa.BeginPrint, AddressOf print.preparaStampa
+        AddHandler stampa.PrintPage, AddressOf print.inizioStampa
 
         print.tabellaDaStampare = Me.impOrdiniList
         print.printHeader = "Articoli consegnati a " & strheader
 
         Dim previewDialog As New PrintPreviewDialog 'Dichiaro la finestra di anteprima
 
-        previewDialog.Document = impressesave 'Associo il documento
+        previewDialog.Document = stampa 'Associo il documento
         previewDialog.ShowDialog() 'Mostro il Dialog
 
     End Sub

@@ -24,7 +24,7 @@ Public Class ordini
 
     Public Sub OrdersTree(Optional ByVal anno As String = "", Optional ByVal stagione As String = "")
         ordiniTree.Nodes().Clear()
-        Dim temp As String = ""
+        Dim currYear As String = ""
         Dim newYear As Boolean
         Dim newSeason = ""
 
@@ -37,9 +37,9 @@ Public Class ordini
 
             ' Grouping depends on the ORDER BY above, which sorts by year, then season, then order
             ' number. Each new value of anno or stagione opens a new node.
-            If (dr("anno").ToString <> temp) Then
-                temp = dr("anno").ToString
-                ordiniTree.Nodes.Add(temp, "Anno " & temp, "anno", "anno")
+            If (dr("anno").ToString <> currYear) Then
+                currYear = dr("anno").ToString
+                ordiniTree.Nodes.Add(currYear, "Anno " & currYear, "anno", "anno")
                 newYear = True
             Else
                 newYear = False
@@ -56,11 +56,11 @@ Public Class ordini
                     testo = "stagione estiva"
                 End If
                 ' The season letter is both the node key and the ImageListNode key, "I" or "E".
-                ordiniTree.Nodes(temp).Nodes.Add(newSeason, testo, newSeason, newSeason)
+                ordiniTree.Nodes(currYear).Nodes.Add(newSeason, testo, newSeason, newSeason)
             End If
             ' The order node's Name holds idordine. The click, edit and delete handlers read it
             ' back with Val.
-            ordiniTree.Nodes(temp).Nodes(newSeason).Nodes.Add(dr("idordine"), dr("ordn") & "° ordine", "order", "order")
+            ordiniTree.Nodes(currYear).Nodes(newSeason).Nodes.Add(dr("idordine"), dr("ordn") & "° ordine", "order", "order")
         End While
         cn.Close()
         ' Both keys must match nodes built above. An unknown key returns Nothing from Nodes(key).
@@ -200,10 +200,10 @@ Public Class ordini
         ' Articles without a clothing type or a work type are still listed, because of the RIGHT
         ' and LEFT joins. The newest article comes first.
         query = "SELECT articoli.idarticolo AS idarticolo, lavori.descrizione AS lavoro, capoabbigliamento.descrizione AS abbigliamento, articoli.codarticolo AS codice, articoli.descrizione AS descrizione FROM (capoabbigliamento RIGHT JOIN articoli ON capoabbigliamento.idcapoabb = articoli.idcapoabb) LEFT JOIN lavori ON articoli.idlavoro = lavori.idlavoro WHERE(((articoli.idordine) = " & Val(currentOrder) & ")) ORDER BY articoli.idarticolo DESC"
-        Dim dataAdapterX = New OleDbDataAdapter(query, cn)
-        Dim dataTempX As New DataTable("articoliTable")
-        dataAdapterX.Fill(dataTempX)
-        articoliList.DataSource = dataTempX
+        Dim dataAdapter = New OleDbDataAdapter(query, cn)
+        Dim articoliTable As New DataTable("articoliTable")
+        dataAdapter.Fill(articoliTable)
+        articoliList.DataSource = articoliTable
         cn.Close()
         populateOrdini()
     End Sub
@@ -235,11 +235,11 @@ Public Class ordini
         End Try
 
         query = "SELECT anagrafica,totale FROM ordinigen WHERE ordinigen.idordine=" & Val(currentOrder) & " AND ordinigen.codarticolo=? ORDER BY anagrafica"
-        Dim dataAdapterX = New OleDbDataAdapter(query, cn)
-        dataAdapterX.SelectCommand.Parameters.AddWithValue("?", CodArticolo)
-        Dim dataTempX As New DataTable("ordiniTable")
-        dataAdapterX.Fill(dataTempX)
-        ordiniList.DataSource = dataTempX
+        Dim dataAdapter = New OleDbDataAdapter(query, cn)
+        dataAdapter.SelectCommand.Parameters.AddWithValue("?", CodArticolo)
+        Dim ordiniTable As New DataTable("ordiniTable")
+        dataAdapter.Fill(ordiniTable)
+        ordiniList.DataSource = ordiniTable
         cn.Close()
         buttonOrderEnable()
     End Sub
@@ -346,19 +346,19 @@ Public Class ordini
     End Sub
 
     Private Sub buttonTXT_Click(sender As System.Object, e As System.EventArgs) Handles buttonTXT.Click
-        Dim openNoTEPad As New Process
-        With openNoTEPad.StartInfo
+        Dim openNotepad As New Process
+        With openNotepad.StartInfo
             .Arguments = """ordini/ord" & currentOrder.ToString.PadLeft(6, "0") & "_trac.txt"""
             .UseShellExecute = True
             .WindowStyle = ProcessWindowStyle.Normal
             .FileName = "notepad.exe"
         End With
         Try
-            openNoTEPad.Start()
+            openNotepad.Start()
             ' Close only releases this Process object; Notepad keeps running. If Start fails, the
             ' ordini folder opens instead.
-            openNoTEPad.Close()
-            openNoTEPad.Dispose()
+            openNotepad.Close()
+            openNotepad.Dispose()
         Catch ex As Exception
             Process.Start("explorer.exe", "ordini")
         End Try

@@ -16,11 +16,11 @@ Public Class ordini_lavescl
         Dim dbadapt As New OleDbDataAdapter(queryString, dbconn)
         ' Positional OleDb parameter; it fills the ? inside the NOT IN subquery.
         dbadapt.SelectCommand.Parameters.AddWithValue("?", ordini.currentOrder)
-        Dim impstable As New DataTable("ordiniLavTable")
-        dbadapt.Fill(impstable)
+        Dim lavtable As New DataTable("ordiniLavTable")
+        dbadapt.Fill(lavtable)
 
         ' Columns bind by DataPropertyName; the Posizione column reads idposizione.
-        lavesclListPrint.DataSource = impstable
+        lavesclListPrint.DataSource = lavtable
 
         dbconn.Close()
         ordini.Cursor = Cursors.Default
