@@ -39,10 +39,8 @@ Module Module1
         Return ""
     End Function
     Function apici(ByVal str As String)
-        Dim ret As String = ""
         ' Doubling single quotes lets the text sit inside a quoted SQL string literal.
-        ret = str.Replace("'", "''")
-        Return ret
+        Return str.Replace("'", "''")
     End Function
     Sub wait(ByVal interval As Integer)
         Dim sw As New Stopwatch

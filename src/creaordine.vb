@@ -38,17 +38,13 @@ Public Class creaordine
     End Sub
 
     Private Sub ord2db()
-        Dim rigaWriter As String
-        Dim codimpresa, anno, numeroOrdine, ordn, idarticolo, tgiaccaest, tgiaccainv, tpantest, tpantinv, tgiubest, tgiubinv, nscarpest, nscarpinv, lavoratoreImpresa, codlavoratore As Integer
-        Dim anagrafica, anag, indirizzo, citta, cap, prov, stagione, piva, casa, cell, email, tipoimpresa, riferimento, mail_rif, cell_rif, data, codarticolo As String
-        Dim dataora, data_nasc, data_ass, tipo, taglia, descrizioneCapo, campo As String
-        Dim listaLavoratori() As String
-        Dim i, varCount, varNum, totale, curCantiere, curImpresa, prevImpresa As Integer
-        Dim sommatot As Decimal = 0
+        Dim codimpresa, anno, numeroOrdine, ordn, idarticolo, codlavoratore As Integer
+        Dim stagione, codarticolo As String
+        Dim dataora, tipo, descrizioneCapo As String
+        Dim varNum As Integer
         Dim sql As String
         Dim dataReader1, dataReader2 As OleDbDataReader
         Dim command As OleDbCommand
-        Dim trovato As Boolean
         Dim misura, curLav As Integer
         If ordini.articoliList.RowCount > 0 And ordini.currentOrder > 0 Then
             numeroOrdine = ordini.currentOrder
@@ -159,7 +155,7 @@ Public Class creaordine
                         End If
                     Next
                 End If
-                importProgress.Value = Val(importProgress.Value) + 1
+                importProgress.Value = importProgress.Value + 1
             End While
 
             If varNum > 0 Then
@@ -215,7 +211,7 @@ Public Class creaordine
                         dataReader2.Close()
                     End If
 
-                    importProgress.Value = Val(importProgress.Value) + 1
+                    importProgress.Value = importProgress.Value + 1
 
                 End While
             Else
@@ -297,9 +293,8 @@ Public Class creaordine
             Dim dataReader As OleDbDataReader
             Dim command As OleDbCommand
             Dim dataOrdine As Date
-            Dim sql, riga, numordine, codimpresa, anagrafica, indirizzo, cap, citta, data, prov, codmateriale, col As String
+            Dim sql, riga, numordine, codimpresa, anagrafica, indirizzo, cap, citta, data, prov, codmateriale As String
             Dim precedente_codimpresa As Integer
-            Dim i, totale As Integer
             Dim filepath As String = ""
             filepath = "ordini/ord" + numeroOrdine.ToString.PadLeft(6, "0") + "_trac.txt"
 
@@ -336,7 +331,7 @@ Public Class creaordine
                     If citta.Length > 30 Then citta = citta.Substring(0, 30)
                     If prov.Length > 2 Then prov = prov.Substring(0, 2)
                     riga = "A" & codimpresa & anagrafica & indirizzo & cap & citta & prov & data & numordine & "  " & vbCrLf
-                    SaveTextToFile((riga), filepath, True, "")
+                    SaveTextToFile(riga, filepath, True, "")
                     precedente_codimpresa = dataReader("codimpresa")
                 End If
 
@@ -361,13 +356,13 @@ Public Class creaordine
                     If dataReader("t15") > 0 Then riga = riga & dataReader("t15").ToString.PadLeft(3, "0") Else riga = riga & "   "
                     codmateriale = dataReader("tipo").ToString.PadRight(3, " ")
                 Else
-                    riga = riga.ToString.PadLeft(45, " ")
+                    riga = riga.PadLeft(45, " ")
                     codmateriale = "   "
                 End If
                 riga = "B" & codimpresa & riga & "   " & dataReader("totale").ToString.PadLeft(5, "0") & codmateriale & dataReader("codarticolo").ToString.PadRight(10, " ") & vbCrLf
-                SaveTextToFile((riga), filepath, True, "")
+                SaveTextToFile(riga, filepath, True, "")
 
-                importProgress.Value = Val(importProgress.Value) + 1
+                importProgress.Value = importProgress.Value + 1
             End While
             con.Close()
         End If
@@ -385,8 +380,7 @@ Public Class creaordine
             Dim command As OleDbCommand
             Dim codimpresa, curLav As Integer
 
-            Dim sql, data, linearichiesta, tipo, campo As String
-            Dim i, totale As Integer
+            Dim sql, linearichiesta, campo As String
             Dim numArticoli As Integer = 30
             Dim filepath As String = "ordini/ord" + numeroOrdine.ToString.PadLeft(6, "0") + "_gen.pdf"
             Dim filepath2 As String = "ordini/ord" + numeroOrdine.ToString.PadLeft(6, "0") + "_sch.pdf"
@@ -416,8 +410,6 @@ Public Class creaordine
             Dim table As PdfPTable = Nothing
             Dim tableLavoratore As PdfPTable = Nothing
             Dim paragrafo As Paragraph = Nothing
-            Dim first As Boolean = True
-            Dim lavData As String
             Dim bkColor As New BaseColor(220, 220, 220)
 
             'Add Footer Image HERE, add image in every page
@@ -514,7 +506,7 @@ Public Class creaordine
                     cell = New PdfPCell(New Phrase("nato il " & lav_nasc, font))
                     cell.Border = 0
                     cell.PaddingBottom = 4
-                    cell.HorizontalAlignment = 2
+                    cell.HorizontalAlignment = Element.ALIGN_RIGHT
                     cell.BackgroundColor = bkColor
                     tableLavoratore.AddCell(cell)
 
@@ -545,7 +537,7 @@ Public Class creaordine
                 cell.BorderColorBottom = bkColor
                 cell.BorderWidthBottom = 0.5
                 table.AddCell(cell)
-                importProgress.Value = Val(importProgress.Value) + 1
+                importProgress.Value = importProgress.Value + 1
             End While
             addMateriale(tableLavoratore, table, doc, doc2, docwr)
             addFooter(doc, Footer)
@@ -575,7 +567,7 @@ Public Class creaordine
 
         Dim phr As New Phrase(" Firma per ricevuta   _______________________________________", New Font(FontFactory.GetFont("ARIAL", 8)))
         cell = New PdfPCell(phr)
-        cell.HorizontalAlignment = 2
+        cell.HorizontalAlignment = Element.ALIGN_RIGHT
         cell.PaddingTop = 15
         cell.PaddingBottom = 0
         cell.Colspan = 3
@@ -612,7 +604,7 @@ Public Class creaordine
         font = FontFactory.GetFont("ARIAL", 9)
         phr = New Phrase(header_dett, font)
         cell = New PdfPCell(phr)
-        cell.HorizontalAlignment = 2
+        cell.HorizontalAlignment = Element.ALIGN_RIGHT
         cell.Rowspan = 4
         cell.Border = 0
         tableMaterialeLav.AddCell(cell)
@@ -724,13 +716,13 @@ Public Class creaordine
         cell = New PdfPCell(phr)
         cell.PaddingBottom = 4
         cell.BackgroundColor = bkColor2
-        cell.HorizontalAlignment = 1
+        cell.HorizontalAlignment = Element.ALIGN_CENTER
         materialeLav.AddCell(cell)
         phr = New Phrase("TAGLIA CAMBIO", New Font(FontFactory.GetFont("ARIAL", 8, Font.BOLD)))
         cell = New PdfPCell(phr)
         cell.PaddingBottom = 4
         cell.BackgroundColor = bkColor2
-        cell.HorizontalAlignment = 1
+        cell.HorizontalAlignment = Element.ALIGN_CENTER
         materialeLav.AddCell(cell)
 
         tableMateriale.DeleteLastRow()

@@ -102,7 +102,7 @@ Public Class creariepilogo
 
         ' intestazione documento
         ' -----------------------------------------------------------------------------
-        frasetta = New Paragraph("RIEPILOGO TAGLIE ARTICOLI", New iTextSharp.text.Font(FontFactory.GetFont("ARIAL", 10, 1)))
+        frasetta = New Paragraph("RIEPILOGO TAGLIE ARTICOLI", New iTextSharp.text.Font(FontFactory.GetFont("ARIAL", 10, iTextSharp.text.Font.BOLD)))
         frasetta.SpacingAfter = 3
         doc.Add(frasetta)
         frasetta = New Paragraph(intestazioneordine, New iTextSharp.text.Font(FontFactory.GetFont("ARIAL", 8)))
@@ -116,11 +116,11 @@ Public Class creariepilogo
 
                 ' scrivo la riga col totale articoli
                 If coddamettere <> "" Then
-                    frasetta = New Paragraph("Tot", New iTextSharp.text.Font(FontFactory.GetFont("ARIAL", 8, 1)))
+                    frasetta = New Paragraph("Tot", New iTextSharp.text.Font(FontFactory.GetFont("ARIAL", 8, iTextSharp.text.Font.BOLD)))
                     cella = New PdfPCell(frasetta)
                     cella.BackgroundColor = myColor
                     table.AddCell(cella)
-                    frasetta = New Paragraph(totqtaart, New iTextSharp.text.Font(FontFactory.GetFont("ARIAL", 8, 0)))
+                    frasetta = New Paragraph(totqtaart, New iTextSharp.text.Font(FontFactory.GetFont("ARIAL", 8, iTextSharp.text.Font.NORMAL)))
                     cella = New PdfPCell(frasetta)
                     table2.AddCell(cella)
 
@@ -147,16 +147,16 @@ Public Class creariepilogo
 
 
                 'stampo la descrizione del nuovo articolo
-                frasetta = New Paragraph("cod. " & dbReader("codarticolo") & " - " & dbReader("descrizione") & vbNewLine, New iTextSharp.text.Font(FontFactory.GetFont("ARIAL", 8, 1)))
+                frasetta = New Paragraph("cod. " & dbReader("codarticolo") & " - " & dbReader("descrizione") & vbNewLine, New iTextSharp.text.Font(FontFactory.GetFont("ARIAL", 8, iTextSharp.text.Font.BOLD)))
                 doc.Add(frasetta)
 
-                frasetta = New Paragraph("Taglia", New iTextSharp.text.Font(FontFactory.GetFont("ARIAL", 8, 1)))
+                frasetta = New Paragraph("Taglia", New iTextSharp.text.Font(FontFactory.GetFont("ARIAL", 8, iTextSharp.text.Font.BOLD)))
                 cella = New PdfPCell(frasetta)
 
                 cella.BackgroundColor = myColor
                 table.AddCell(cella)
 
-                frasetta = New Paragraph("Qta", New iTextSharp.text.Font(FontFactory.GetFont("ARIAL", 8, 1)))
+                frasetta = New Paragraph("Qta", New iTextSharp.text.Font(FontFactory.GetFont("ARIAL", 8, iTextSharp.text.Font.BOLD)))
                 cella = New PdfPCell(frasetta)
                 table2.AddCell(cella)
 
@@ -164,12 +164,12 @@ Public Class creariepilogo
 
             End If
 
-            frasetta = New Paragraph(dbReader("taglia"), New iTextSharp.text.Font(FontFactory.GetFont("ARIAL", 8, 1)))
+            frasetta = New Paragraph(dbReader("taglia"), New iTextSharp.text.Font(FontFactory.GetFont("ARIAL", 8, iTextSharp.text.Font.BOLD)))
             cella = New PdfPCell(frasetta)
             cella.BackgroundColor = myColor
             table.AddCell(cella)
 
-            frasetta = New Paragraph(dbReader("somma"), New iTextSharp.text.Font(FontFactory.GetFont("ARIAL", 8, 0)))
+            frasetta = New Paragraph(dbReader("somma"), New iTextSharp.text.Font(FontFactory.GetFont("ARIAL", 8, iTextSharp.text.Font.NORMAL)))
             cella = New PdfPCell(frasetta)
             table2.AddCell(cella)
             ' The article total is the sum of its size counts. For example, sizes counted 3 and 5
@@ -183,11 +183,11 @@ Public Class creariepilogo
         ' rows, only the headings are printed.
         If coddamettere <> "" Then
             'stampo le ultime righe 
-            frasetta = New Paragraph("Tot", New iTextSharp.text.Font(FontFactory.GetFont("ARIAL", 8, 1)))
+            frasetta = New Paragraph("Tot", New iTextSharp.text.Font(FontFactory.GetFont("ARIAL", 8, iTextSharp.text.Font.BOLD)))
             cella = New PdfPCell(frasetta)
             cella.BackgroundColor = myColor
             table.AddCell(cella)
-            frasetta = New Paragraph(totqtaart, New iTextSharp.text.Font(FontFactory.GetFont("ARIAL", 8, 0)))
+            frasetta = New Paragraph(totqtaart, New iTextSharp.text.Font(FontFactory.GetFont("ARIAL", 8, iTextSharp.text.Font.NORMAL)))
             cella = New PdfPCell(frasetta)
             table2.AddCell(cella)
 

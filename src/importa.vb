@@ -116,7 +116,7 @@ Public Class importa
                     End Try
                 End If
 
-                importProgress.Value = Val(importProgress.Value) + 1
+                importProgress.Value = importProgress.Value + 1
             End If
         Next i
 

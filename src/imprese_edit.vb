@@ -41,7 +41,6 @@ Public Class imprese_edit
         Cmd = New OleDbCommand(query, cn)
         dr = Cmd.ExecuteReader
         If dr.Read() Then
-            Dim imp As String = ""
             newimp_cod.Text = dr(0)
             newimp_anagr.Text = dr(2)
             newimp_ind.Text = dr(3)

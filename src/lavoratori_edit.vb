@@ -61,7 +61,6 @@ Public Class lavoratori_edit
         ' If no row matches, the fields stay empty and Save and Delete keep their designer state,
         ' which is disabled.
         If dr.Read() Then
-                Dim tmp As String = ""
                 ' These ordinals follow the column order of lavoratori.*, and column 2 is not
                 ' shown. lavoratori has 19 columns, which puts taglie.idlavoro at 19 and the sizes
                 ' at 20–27.

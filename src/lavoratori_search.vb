@@ -13,8 +13,8 @@ Public Class lavoratori_search
     End Sub
 
     Private Sub lavoratori_search_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles impsearch_anag.KeyUp, impsearch_piva.KeyUp
-        ' 13 is Enter, so pressing Enter in either box runs the search.
-        If e.KeyValue = 13 Then
+        ' Enter in either box runs the search.
+        If e.KeyValue = Keys.Enter Then
             cercaLav()
         End If
     End Sub
@@ -37,7 +37,7 @@ Public Class lavoratori_search
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Me.Cursor = Cursors.WaitCursor
         ' Both patterns are reset to '*' instead of clearing the filter.
-        lavoratori.LavoratoriBindingSource.Filter = String.Format("anagrafica LIKE '*' AND codfisc LIKE '*'")
+        lavoratori.LavoratoriBindingSource.Filter = "anagrafica LIKE '*' AND codfisc LIKE '*'"
         Me.Cursor = Cursors.Default
     End Sub
 

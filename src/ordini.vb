@@ -248,8 +248,7 @@ Public Class ordini
 
 
     Private Sub ordiniTree_NodeMouseClick(sender As System.Object, e As System.Windows.Forms.TreeNodeMouseClickEventArgs) Handles ordiniTree.NodeMouseClick
-        Dim CurrentNode As New TreeNode
-        CurrentNode = e.Node
+        Dim CurrentNode As TreeNode = e.Node
         ' Clicking a year or season node sets currentOrder to 0, which empties the article grid.
         currentOrder = 0
         If exists(CurrentNode) Then
