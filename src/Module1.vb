@@ -42,6 +42,11 @@ Module Module1
         ' Doubling single quotes lets the text sit inside a quoted SQL string literal.
         Return str.Replace("'", "''")
     End Function
+    Function filtroLike(ByVal str As String) As String
+        ' For a LIKE '*...*' pattern of a binding source's filter: the filter's wildcard * is
+        ' dropped, quotes are doubled, and brackets and % are matched as such.
+        Return System.Text.RegularExpressions.Regex.Replace(apici(str.Replace("*", "")), "[\[\]%]", "[$0]")
+    End Function
     Sub wait(ByVal interval As Integer)
         Dim sw As New Stopwatch
         sw.Start()

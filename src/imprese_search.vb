@@ -20,13 +20,8 @@ Public Class imprese_search
     Private Sub cercaImp()
         'cambia cursore per visualizzare che c'è un'elaborazione in atto
         Me.Cursor = Cursors.WaitCursor
-        ' Asterisks are removed because they are the filter's wildcard. Single quotes are doubled
-        ' so the text stays inside the quoted pattern, and brackets and % are matched as such.
-        Dim anag As String = impsearch_anag.Text.Replace("*", "")
-        anag = anag.Replace("'", "''")
-        anag = System.Text.RegularExpressions.Regex.Replace(anag, "[\[\]%]", "[$0]")
-        Dim piva As String = impsearch_piva.Text.Replace("*", "").Replace("'", "''")
-        piva = System.Text.RegularExpressions.Regex.Replace(piva, "[\[\]%]", "[$0]")
+        Dim anag As String = filtroLike(impsearch_anag.Text)
+        Dim piva As String = filtroLike(impsearch_piva.Text)
         ' A row must contain the name and, in either piva or codfisc, the tax code; an empty piva
         ' or codfisc counts as "".
         imprese.ImpreseBindingSource.Filter = String.Format("anagrafica LIKE '*{0}*' AND (IsNull(piva, '') LIKE '*{1}*' OR IsNull(codfisc, '') LIKE '*{1}*')", anag, piva)

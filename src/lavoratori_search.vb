@@ -21,14 +21,9 @@ Public Class lavoratori_search
 
     Private Sub cercaLav()
         Me.Cursor = Cursors.WaitCursor
-        Dim anagstr As String = impsearch_anag.Text.Replace("*", "")
-        anagstr = anagstr.Replace("'", "''")
-        anagstr = System.Text.RegularExpressions.Regex.Replace(anagstr, "[\[\]%]", "[$0]")
-        Dim pivastr As String = impsearch_piva.Text.Replace("*", "").Replace("'", "''")
-        pivastr = System.Text.RegularExpressions.Regex.Replace(pivastr, "[\[\]%]", "[$0]")
-        ' This filters the lavoratori form's binding source. "*" is removed because it is the
-        ' wildcard in this filter syntax, quotes are doubled so an apostrophe stays inside the
-        ' literal, and brackets and % are matched as such.
+        Dim anagstr As String = filtroLike(impsearch_anag.Text)
+        Dim pivastr As String = filtroLike(impsearch_piva.Text)
+        ' This filters the lavoratori form's binding source.
         lavoratori.LavoratoriBindingSource.Filter = String.Format("anagrafica LIKE '*{0}*' AND codfisc LIKE '*{1}*'", anagstr, pivastr)
         Me.Cursor = Cursors.Default
 
